@@ -1,0 +1,4 @@
+Partial Class 人防计算软件
+    Inherits System.Windows.Forms.Form
+
+End Class
