@@ -10,6 +10,10 @@ Public Module 界面
     Private 线程 As Thread
 
     Public Sub 执行(动作 As Action)
+        If Thread.CurrentThread Is 线程 Then
+            动作()
+            Return
+        End If
         If 线程 Is Nothing Then
             线程 = New Thread(Sub()
                                 For Each 项 In 队列.GetConsumingEnumerable()
@@ -66,9 +70,10 @@ Public Module 界面
     ''' <summary>像程序启动那样运行 主程序（应用程序框架的 Main）；主窗口显示后交给 检查，再关闭它使 主程序 返回。</summary>
     Public Sub 启动(主程序 As Action, 检查 As Action(Of Form))
         Dim 错误 As Exception = Nothing
+        Dim 已有 As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
         Dim 计时器 As New System.Windows.Forms.Timer With {.Interval = 200}
         AddHandler 计时器.Tick, Sub()
-                                 Dim 主窗口 As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible)
+                                 Dim 主窗口 As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso Not 已有.Contains(f))
                                  If 主窗口 Is Nothing Then Exit Sub
                                  计时器.Stop()
                                  Try

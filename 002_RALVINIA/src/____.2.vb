@@ -64,10 +64,10 @@ Public Class 矩形承台
                 End If
             Else
                 If MGJ2 = 0 Then
-                    Acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "10000", 长度X通1 & ";", Y直径(1) + Y直径(2), 长根Y通1 & "*" & GJSL.Text, "X向底筋,@" & Y直径(3), ""})
+                    Acad.arrL.Add({"", "10000", 长度X通1 & ";", Y直径(1) + Y直径(2), 长根Y通1 & "*" & GJSL.Text, "Y向底筋,@" & Y直径(3), ""})
                 End If
                 If MGJ2 > 0 Then
-                    Acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "10202", Y弯钩 & ";" & 长度X通1 & ";" & Y弯钩, Y直径(1) + Y直径(2), 长根Y通1 & "*" & GJSL.Text, "X向底筋,@" & Y直径(3), ""})
+                    Acad.arrL.Add({"", "10202", Y弯钩 & ";" & 长度X通1 & ";" & Y弯钩, Y直径(1) + Y直径(2), 长根Y通1 & "*" & GJSL.Text, "Y向底筋,@" & Y直径(3), ""})
                 End If
             End If
         ElseIf 计算设置.SF.Text = "否" Then '不重叠

@@ -5,8 +5,8 @@ Public Class 矩形斜边基坑
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim a, b, c, d As Integer
         ' 0.577 is tan 30°, so a 60° slope gives a horizontal width of depth × 0.577, stored in
-        ' Integer with banker's rounding. For example, H = 1500 gives 865.5, which becomes 866. At
-        ' 45° the width equals the depth.
+        ' Integer with banker's rounding. For example, H = 1500 gives 865.4999… in floating point,
+        ' which becomes 865. At 45° the width equals the depth.
         a = Val(H.Text) * 0.577
         b = Val(H.Text) * 0.577
         c = Val(H.Text) * 0.577
