@@ -96,3 +96,16 @@ Public Module 界面
         Return f.Text
     End Function
 End Module
+
+Public Module 文件框
+    ''' <summary>在 Mono 的打开/保存文件对话框中填入路径并按确认键。</summary>
+    Public Function 选文件(路径 As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim 标签 As Label = f.Controls.OfType(Of Label)().First(Function(l) l.Text.StartsWith("File name"))
+                   Dim 框 As ComboBox = f.Controls.OfType(Of ComboBox)().Where(Function(c) c.GetType() Is GetType(ComboBox)).
+                       OrderBy(Function(c) Math.Abs(c.Top - 标签.Top)).First()
+                   框.Text = 路径
+                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+               End Sub
+    End Function
+End Module

@@ -91,17 +91,17 @@ Partial Public Class 人防计算软件
         设置.ZJ2.Text = data.GetValue("58#", "0")
         设置.ZJ3.Text = data.GetValue("59#", "0")
         设置.WZCD.Text = data.GetValue("60#", "0")
-        设置.DTKJ.Text = data.GetValue("61#", "0")
+        设置.DWGS.Text = data.GetValue("61#", "0")
         设置.TextBox10.Text = data.GetValue("62#", "0")
         设置.ComboBox1.Text = data.GetValue("63#", "0")
 
         双层.Text = data.GetValue("64#", "0")
         LJCD.Text = data.GetValue("65#", "0")
 
-        ' MC reads key 67#. This control and the ones after it follow fixed keys, so each one's
-        ' key has to stay as written here to read existing files.
-        MC.Text = data.GetValue("67#", "0")
-        数量.Text = data.GetValue("68#", "0")
+        ' MC reads key 66#, 数量 67# and JM 68#, the keys both save handlers write them under.
+        MC.Text = data.GetValue("66#", "0")
+        数量.Text = data.GetValue("67#", "0")
+        JM.Text = data.GetValue("68#", "0")
         JJ.Text = data.GetValue("69#", "0")
         BJ.Text = data.GetValue("70#", "0")
         HJ.Text = data.GetValue("71#", "0")
@@ -175,7 +175,7 @@ Partial Public Class 人防计算软件
     ''' <summary>
     ''' Shows only a notice. No file is written and no input is read.
     ''' </summary>
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click, 导出料表.Click
         MsgBox("正在完善中，敬请期待!!!", MsgBoxStyle.OkOnly, "友情提示!!!")
     End Sub
 
