@@ -258,7 +258,7 @@ Namespace Autodesk.AutoCAD.Interop
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(Index As Object) As AcadEntity
+        Default Public ReadOnly Property Item(Index As Object) As Object
             Get
                 Return 项(CInt(Index))
             End Get
