@@ -1,6 +1,6 @@
 Imports System.Text.RegularExpressions
 Module Module1
-    Public CAD As MBJS.CAD
+    Public CAD As New MBJS.CAD
     ''' <summary>
     ''' Returns the label with its first "N+" reduced to "N" and moves Txt on to "N+1+". For
     ''' example, "KL3+" returns "KL3" and Txt becomes "KL4+". Text without digits followed by "+" is
