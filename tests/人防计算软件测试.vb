@@ -110,7 +110,7 @@ Public Class 人防计算软件测试
               Sub(f)
                   Dim d = CType(f, 暗柱箍筋)
                   d.Button7.PerformClick()
-                  结果 = String.Join(",", d.规范间距.Text, d.Controls.Find("自定义", True)(0).Text, d.搭接长度.Text, d.搭接区个数.Text, d.非搭接区个数.Text, d.GJSL.Text)
+                  结果 = String.Join(",", d.规范间距.Text, 控件(d, "自定义").Text, d.搭接长度.Text, d.搭接区个数.Text, d.非搭接区个数.Text, d.GJSL.Text)
                   d.RadioButton1.Checked = True
                   d.Button7.PerformClick()
                   结果 &= "|" & String.Join(",", d.搭接区个数.Text, d.非搭接区个数.Text, d.GJSL.Text)

@@ -109,3 +109,17 @@ Public Module 文件框
                End Sub
     End Function
 End Module
+
+Public Module 点击
+    ''' <summary>像用户点击那样触发控件的 Click（标签、复选框没有 PerformClick）。</summary>
+    Public Sub 单击(控件 As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(控件, {EventArgs.Empty})
+    End Sub
+End Module
+
+Public Module 查找
+    ''' <summary>按名称找窗体上的控件（设计器声明为 Private 的也能找到）。</summary>
+    Public Function 控件(窗体 As Control, 名称 As String) As Control
+        Return 窗体.Controls.Find(名称, True).Single()
+    End Function
+End Module

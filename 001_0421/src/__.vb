@@ -54,7 +54,7 @@ Public Class 桩芯
         If JFJinG(0) <> "" Then
             JFzhLa = JFJinG(0)
         Else
-            JFzhLa = Math.Round(JFH * 3.14 / JFGuJin(3))
+            JFzhLa = Math.Round(JFH * 3.14 / JFJinG(3))
         End If
         If CheckBox7.Checked Then '根据是否有托板生成主筋
             CAD.Acad.arrL.Add(New String() {"桩芯", "10200", Lg & ";" & Lm & ";", ZhuJin(1) & ZhuJin(2), ZhuJin(0) & "*" & TextBox41.Text, "主筋", ""})
