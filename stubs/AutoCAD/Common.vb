@@ -61,107 +61,10 @@ Namespace Autodesk.AutoCAD.Interop.Common
         End Sub
     End Class
 
-    Public Class AcadText
+    ''' <summary>单行与多行文字共有的内容、插入点和字高。</summary>
+    Public MustInherit Class 文字实体
         Inherits AcadEntity
-        Private 文字 As String, 插入点 As Double(), 高 As Double
-        Friend 旋转 As Double
-
-        Friend Sub New(文字 As String, 插入点 As Double(), 高 As Double)
-            Me.文字 = 文字
-            Me.插入点 = 插入点
-            Me.高 = 高
-        End Sub
-
-        Public Overrides ReadOnly Property ObjectName As String
-            Get
-                Return "AcDbText"
-            End Get
-        End Property
-
-        Friend Overrides ReadOnly Property DXF名 As String
-            Get
-                Return "TEXT"
-            End Get
-        End Property
-
-        Friend Overrides Function 描述() As String
-            Return """" & 文字 & """ at " & 点文字(插入点) & " height " & 数(高) & If(旋转 <> 0, " rotation " & 数(旋转), "")
-        End Function
-
-        Friend Overrides Function 参考点() As Double()
-            Return InsertionPoint
-        End Function
-
-        Public Property TextString As String
-            Get
-                Return 文字
-            End Get
-            Set(value As String)
-                文字 = value
-                改("TextString", """" & value & """")
-            End Set
-        End Property
-
-        Public ReadOnly Property InsertionPoint As Object
-            Get
-                Return 插入点.Clone()
-            End Get
-        End Property
-
-        Public Property Height As Double
-            Get
-                Return 高
-            End Get
-            Set(value As Double)
-                高 = value
-                改("Height", 数(value))
-            End Set
-        End Property
-
-        Public Property Rotation As Double
-            Get
-                Return 旋转
-            End Get
-            Set(value As Double)
-                旋转 = value
-                改("Rotation", 数(value))
-            End Set
-        End Property
-
-        ''' <summary>绕基点转动：插入点随之转动，文字角度增加。</summary>
-        Public Sub Rotate(BasePoint As Object, RotationAngle As Double)
-            Dim 基点() As Double = 点(BasePoint)
-            Dim dx As Double = 插入点(0) - 基点(0), dy As Double = 插入点(1) - 基点(1)
-            插入点 = {基点(0) + dx * Math.Cos(RotationAngle) - dy * Math.Sin(RotationAngle), 基点(1) + dx * Math.Sin(RotationAngle) + dy * Math.Cos(RotationAngle), 插入点(2)}
-            Rotation = 旋转 + RotationAngle
-        End Sub
-    End Class
-
-    Public Class AcadMText
-        Inherits AcadEntity
-        Private 文字 As String, 插入点 As Double(), 宽 As Double, 高 As Double = 250
-
-        Friend Sub New(插入点 As Double(), 宽 As Double, 文字 As String)
-            Me.插入点 = 插入点
-            Me.宽 = 宽
-            Me.文字 = 文字
-        End Sub
-
-        Public Overrides ReadOnly Property ObjectName As String
-            Get
-                Return "AcDbMText"
-            End Get
-        End Property
-
-        Friend Overrides ReadOnly Property DXF名 As String
-            Get
-                Return "MTEXT"
-            End Get
-        End Property
-
-        Friend Overrides Function 描述() As String
-            Return """" & 文字 & """ at " & 点文字(插入点) & " width " & 数(宽)
-        End Function
+        Protected 文字 As String, 插入点 As Double(), 高 As Double
 
         Friend Overrides Function 参考点() As Double()
             Return 插入点.Clone()
@@ -192,6 +95,79 @@ Namespace Autodesk.AutoCAD.Interop.Common
                 改("Height", 数(value))
             End Set
         End Property
+    End Class
+
+    Public Class AcadText
+        Inherits 文字实体
+        Friend 旋转 As Double
+
+        Friend Sub New(文字 As String, 插入点 As Double(), 高 As Double)
+            Me.文字 = 文字
+            Me.插入点 = 插入点
+            Me.高 = 高
+        End Sub
+
+        Public Overrides ReadOnly Property ObjectName As String
+            Get
+                Return "AcDbText"
+            End Get
+        End Property
+
+        Friend Overrides ReadOnly Property DXF名 As String
+            Get
+                Return "TEXT"
+            End Get
+        End Property
+
+        Friend Overrides Function 描述() As String
+            Return """" & 文字 & """ at " & 点文字(插入点) & " height " & 数(高) & If(旋转 <> 0, " rotation " & 数(旋转), "")
+        End Function
+
+        Public Property Rotation As Double
+            Get
+                Return 旋转
+            End Get
+            Set(value As Double)
+                旋转 = value
+                改("Rotation", 数(value))
+            End Set
+        End Property
+
+        ''' <summary>绕基点转动：插入点随之转动，文字角度增加。</summary>
+        Public Sub Rotate(BasePoint As Object, RotationAngle As Double)
+            Dim 基点() As Double = 点(BasePoint)
+            Dim dx As Double = 插入点(0) - 基点(0), dy As Double = 插入点(1) - 基点(1)
+            插入点 = {基点(0) + dx * Math.Cos(RotationAngle) - dy * Math.Sin(RotationAngle), 基点(1) + dx * Math.Sin(RotationAngle) + dy * Math.Cos(RotationAngle), 插入点(2)}
+            Rotation = 旋转 + RotationAngle
+        End Sub
+    End Class
+
+    Public Class AcadMText
+        Inherits 文字实体
+        Private ReadOnly 宽 As Double
+
+        Friend Sub New(插入点 As Double(), 宽 As Double, 文字 As String)
+            Me.插入点 = 插入点
+            Me.宽 = 宽
+            Me.文字 = 文字
+            高 = 250
+        End Sub
+
+        Public Overrides ReadOnly Property ObjectName As String
+            Get
+                Return "AcDbMText"
+            End Get
+        End Property
+
+        Friend Overrides ReadOnly Property DXF名 As String
+            Get
+                Return "MTEXT"
+            End Get
+        End Property
+
+        Friend Overrides Function 描述() As String
+            Return """" & 文字 & """ at " & 点文字(插入点) & " width " & 数(宽)
+        End Function
     End Class
 
     Public Class AcadLine
