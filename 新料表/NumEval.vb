@@ -1,9 +1,10 @@
 ''' <summary>计算弯钩、长度等设置中的算式（调用方已把 d 换成直径）：+ - * / 和括号。</summary>
 Public Class NumEval
     Public Shared Function Eval(表达式 As String) As Double
+        Dim 式 As String = 表达式.Replace(" ", "")
         Dim 位置 As Integer = 0
-        Dim 结果 As Double = 加减(表达式.Replace(" ", ""), 位置)
-        If 位置 < 表达式.Replace(" ", "").Length Then Throw New FormatException("算式有误: " & 表达式)
+        Dim 结果 As Double = 加减(式, 位置)
+        If 位置 < 式.Length Then Throw New FormatException("算式有误: " & 表达式)
         Return 结果
     End Function
 
