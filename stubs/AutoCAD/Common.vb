@@ -237,12 +237,6 @@ Namespace Autodesk.AutoCAD.Interop.Common
             Return "(" & String.Join(" ", 点组) & ")"
         End Function
 
-        Public ReadOnly Property Coordinates As Object
-            Get
-                Return 坐标.Clone()
-            End Get
-        End Property
-
         Public Property ConstantWidth As Double
             Get
                 Return 宽
@@ -325,11 +319,5 @@ Namespace Autodesk.AutoCAD.Interop.Common
         Friend Overrides Function 描述() As String
             Return Name & " at " & 点文字(插入点)
         End Function
-
-        Public ReadOnly Property InsertionPoint As Object
-            Get
-                Return 插入点.Clone()
-            End Get
-        End Property
     End Class
 End Namespace

@@ -178,7 +178,6 @@ Namespace Autodesk.AutoCAD.Interop
     End Class
 
     Public Class AcadSelectionSets
-        Implements IEnumerable
         Private ReadOnly 集合 As New List(Of AcadSelectionSet)
         Friend ReadOnly 文档 As AcadDocument
 
@@ -195,28 +194,15 @@ Namespace Autodesk.AutoCAD.Interop
 
         Default Public ReadOnly Property Item(Index As Object) As AcadSelectionSet
             Get
-                If TypeOf Index Is String Then
-                    Dim 选集 As AcadSelectionSet = 集合.FirstOrDefault(Function(s) s.Name = CStr(Index))
-                    If 选集 Is Nothing Then Throw New COMException("没有选择集: " & CStr(Index))
-                    Return 选集
-                End If
-                Return 集合(CInt(Index))
-            End Get
-        End Property
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return 集合.Count
+                Dim 选集 As AcadSelectionSet = 集合.FirstOrDefault(Function(s) s.Name = CStr(Index))
+                If 选集 Is Nothing Then Throw New COMException("没有选择集: " & CStr(Index))
+                Return 选集
             End Get
         End Property
 
         Friend Sub 移除(选集 As AcadSelectionSet)
             集合.Remove(选集)
         End Sub
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return 集合.GetEnumerator()
-        End Function
     End Class
 
     Public Class AcadSelectionSet
@@ -379,12 +365,6 @@ Namespace Autodesk.AutoCAD.Interop
             If 打印 Then 输出("add #" & 项.号 & " " & 项.ObjectName & " " & 项.描述() & If(TypeOf Me Is AcadModelSpace, "", " in block " & Name))
             Return 项
         End Function
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return 实体.Count
-            End Get
-        End Property
 
         Public Function AddText(TextString As String, InsertionPoint As Object, Height As Double) As AcadText
             Return 放入(New AcadText(TextString, 点(InsertionPoint), Height))
