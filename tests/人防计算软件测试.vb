@@ -109,15 +109,25 @@ Public Class 人防计算软件测试
         点菜单(Function(f As Global.人防计算软件.人防计算软件) f.暗柱计算ToolStripMenuItem,
               Sub(f)
                   Dim d = CType(f, 暗柱箍筋)
-                  d.Button7.PerformClick()
-                  结果 = String.Join(",", d.规范间距.Text, 控件(d, "自定义").Text, d.搭接长度.Text, d.搭接区个数.Text, d.非搭接区个数.Text, d.GJSL.Text)
+                  Dim 查看 = Function(输入 As String)
+                               Dim 值() As String = If(输入 = "", New String() {}, 输入.Split(","c)), 名() As String = {"钢筋直径", "系数", "锚固", "楼高", "非搭接区间距", "自定义"}
+                               For i = 0 To 值.Length - 1 : 控件(d, 名(i)).Text = 值(i) : Next
+                               d.Button7.PerformClick()
+                               Return String.Join(",", d.规范间距.Text, 控件(d, "自定义").Text, d.搭接长度.Text, d.搭接区个数.Text, d.非搭接区个数.Text, d.GJSL.Text)
+                           End Function
+                  结果 = 查看("")
                   d.RadioButton1.Checked = True
-                  d.Button7.PerformClick()
-                  结果 &= "|" & String.Join(",", d.搭接区个数.Text, d.非搭接区个数.Text, d.GJSL.Text)
+                  结果 &= "|" & 查看("")
+                  ' 规范 5×22 = 110 取 100，与非搭接区间距相同：(4200-100)/100+1 = 42
+                  d.附加个数.Text = 2 : d.错开距离.Text = 600 : d.低桩距地高度.Text = 400
+                  结果 &= "|" & 查看("22,1.2,35,4200,100,90")
+                  ' 自定义 空时取 100：16×1.2×35 = 672，672/100 → 7，两端 14 个
                   d.RadioButton2.Checked = True
+                  结果 &= "|" & 查看("16,1.2,35,3600,150,")
               End Sub)
+        界面.执行(Sub() 窗体.暗柱箍筋 = Nothing)
         ' 14×1.4×30 = 588；自定义 100：588/100 → 6，两端 12 个；规范 5×14 = 70：588/70 → 8，两端 16 个
-        Assert.Equal("70,100,588,12,9,21|16,10,26", 结果)
+        Assert.Equal("70,100,588,12,9,21|70,100,588,16,10,26|100,90,924,18,25,42|80,100,672,14,16,32", 结果)
     End Sub
 
     <Fact>

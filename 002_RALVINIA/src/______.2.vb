@@ -142,11 +142,11 @@ Public Class 矩形直边柱墩
             If 计算设置.MS2.Checked = True Then
                 If Val(H2.MText) - abh(1) >= MGBS1 * XJS(2) Then
                     acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "10200", HJ1 & ";" & HXGJ3 & "", XJS(1) & XJS(2), CBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
-                    acad.arrL.Add({"", "10002", HXGJ3 & ";" & HJ1 & "", XJS(1) & XJS(2), CBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
+                    acad.arrL.Add({"", "10002", HXGJ3 & ";" & HJ1 & "", XJS(1) & XJS(2), DBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
 
                 Else
                     acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "10008", HXGJ3 & ";" & HJ1 & ";" & HJ2 & "", XJS(1) & XJS(2), CBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
-                    acad.arrL.Add({"", "10800", HJ2 & ";" & HJ1 & ";" & HXGJ3 & "", XJS(1) & XJS(2), CBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
+                    acad.arrL.Add({"", "10800", HJ2 & ";" & HJ1 & ";" & HXGJ3 & "", XJS(1) & XJS(2), DBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
 
                 End If
 

@@ -82,8 +82,8 @@ Public Class 暗柱箍筋
 
         Dim a2, a3 As Integer
 
-        a2 = (Val(楼高.Text) - 100) / a1 + 1
-        a3 = (Val(楼高.Text) - 100) / guifan + 1
+        a2 = (Val(楼高.Text) - 100) / Val(自定义.Text) + 1
+        a3 = (Val(楼高.Text) - 100) / Val(规范间距.Text) + 1
 
         ' If the non-lap spacing equals a lap-zone spacing, the storey is counted uniformly; the
         ' code-spacing check runs last and wins.
