@@ -110,14 +110,14 @@ Public Class 人防计算软件测试
               Sub(f)
                   Dim d = CType(f, 暗柱箍筋)
                   Dim 查看 = Function(输入 As String)
-                               Dim 值() As String = If(输入 = "", New String() {}, 输入.Split(","c)), 名() As String = {"钢筋直径", "系数", "锚固", "楼高", "非搭接区间距", "自定义"}
+                               Dim 值() As String = 输入.Split(","c), 名() As String = {"钢筋直径", "系数", "锚固", "楼高", "非搭接区间距", "自定义"}
                                For i = 0 To 值.Length - 1 : 控件(d, 名(i)).Text = 值(i) : Next
                                d.Button7.PerformClick()
                                Return String.Join(",", d.规范间距.Text, 控件(d, "自定义").Text, d.搭接长度.Text, d.搭接区个数.Text, d.非搭接区个数.Text, d.GJSL.Text)
                            End Function
-                  结果 = 查看("")
+                  结果 = 查看("14,1.4,30,3000,200,100")
                   d.RadioButton1.Checked = True
-                  结果 &= "|" & 查看("")
+                  结果 &= "|" & 查看("14,1.4,30,3000,200,100")
                   ' 规范 5×22 = 110 取 100，与非搭接区间距相同：(4200-100)/100+1 = 42
                   d.附加个数.Text = 2 : d.错开距离.Text = 600 : d.低桩距地高度.Text = 400
                   结果 &= "|" & 查看("22,1.2,35,4200,100,90")
