@@ -1,4 +1,4 @@
-Imports Xunit
+﻿Imports Xunit
 Imports 人防计算软件
 
 Public Class 人防计算软件测试
@@ -124,10 +124,11 @@ Public Class 人防计算软件测试
                   ' 自定义 空时取 100：16×1.2×35 = 672，672/100 → 7，两端 14 个
                   d.RadioButton2.Checked = True
                   结果 &= "|" & 查看("16,1.2,35,3600,150,")
+                  结果 &= "|" & String.Join(",", 界面.弹窗(Sub() 查看("16,1.2,35,3600,,")))
               End Sub)
         界面.执行(Sub() 窗体.暗柱箍筋 = Nothing)
         ' 14×1.4×30 = 588；自定义 100：588/100 → 6，两端 12 个；规范 5×14 = 70：588/70 → 8，两端 16 个
-        Assert.Equal("70,100,588,12,9,21|70,100,588,16,10,26|100,90,924,18,25,42|80,100,672,14,16,32", 结果)
+        Assert.Equal("70,100,588,12,9,21|70,100,588,16,10,26|100,90,924,18,25,42|80,100,672,14,16,32|友情提示!!!|钢筋直径和间距不能为空或零", 结果)
     End Sub
 
     <Fact>
@@ -136,10 +137,18 @@ Public Class 人防计算软件测试
         点菜单(Function(f As Global.人防计算软件.人防计算软件) f.框柱计算ToolStripMenuItem,
               Sub(f)
                   Dim d = CType(f, 框柱箍筋)
-                  d.Button1.PerformClick()
-                  结果 = String.Join(",", d.下加密个数.Text, d.上加密个数.Text, d.中部.Text, d.箍筋总数.Text)
+                  Dim 查看 = Function()
+                               d.Button1.PerformClick()
+                               Return String.Join(",", d.下加密个数.Text, d.上加密个数.Text, d.中部.Text, d.箍筋总数.Text)
+                           End Function
+                  结果 = 查看()
+                  ' 2400/300，加密规范 6，柱长边 200：下 2100/6/100+1 → 4 > 200/100+1 = 3，仍至少 6
+                  控件(d, "层高").Text = 2400 : 控件(d, "梁高").Text = 300 : 控件(d, "加密规范").Text = 6 : 控件(d, "柱长边").Text = 200
+                  结果 &= "|" & 查看()
+                  控件(d, "加密区间距").Text = ""
+                  结果 &= "|" & String.Join(",", 界面.弹窗(Sub() d.Button1.PerformClick()))
               End Sub)
         ' 3000/800，加密 100：下 max(8, 9, 6) = 9，上 max(16, 12, 13) = 16，中部 (3000-1500-800)/200-1 → 2
-        Assert.Equal("9,16,2,27", 结果)
+        Assert.Equal("9,16,2,27|6,8,5,19|友情提示!!!|加密规范和间距不能为空或零", 结果)
     End Sub
 End Class

@@ -1,4 +1,4 @@
-Imports Xunit
+﻿Imports Xunit
 Imports RALVINIA
 
 Public Class 基础构件测试
@@ -292,6 +292,14 @@ Public Class 基础构件测试
         ' 60°：950×1.153 → 1095，+725 = 1820，/1.153 → 1578；斜边 1095/200 → 5 根
         Assert.Equal(行("ZD1<1>件,角度=60°", "3023", "1820;2900;1820;1578", "C25", "20*1", "X底筋,@200", ""), 六十(0))
         Assert.Equal(5, 六十.Where(Function(l) l.Contains("X向斜边")).Count())
+        ' HH 580：(580-25)×1.414 → 785，容得下 X 的 29×25 = 725，容不下 Y 的 29×28 = 812，Y 向斜边带弯钩，
+        ' 角度值也按弯钩形：(1000+580-75-50)×1.414-150 → 1907，/1.414 → 1349
+        Dim 不同径 = 计算(Of 矩形斜边柱墩)(Function(f As 基础构件) f.矩形斜边ToolStripMenuItem1,
+                                     Sub(d)
+                                         d.HH.MText = "580" : d.YJ.Text = "C28@150"
+                                         d.Button1.PerformClick()
+                                     End Sub)
+        Assert.Equal(行("", "5012", "280;1907;4112;1907;280;1349", "C28", "2*1", "Y向斜边,1#,@150", ""), 不同径.First(Function(l) l.Contains("Y向斜边")))
     End Sub
 
     <Fact>
@@ -306,6 +314,14 @@ Public Class 基础构件测试
                       行("", "10000", "2128;", "C16", "22*1", "X向坑壁水平筋,@150", ""),
                       行("", "10000", "2428;", "C16", "22*1", "Y向坑壁水平筋,@150", "")},
                      计算(Of 矩形直边基坑)(Function(f As 基础构件) f.矩形ToolStripMenuItem, Sub(d) d.Button1.PerformClick()))
+        ' 面筋 C12@200 不改 C16@150 水平筋的根数；面筋 1200+2×29×12 = 1896，(1500-100)/200+1 = 8 根
+        Assert.Equal({行("", "10202", "240;2058;240", "C16", "22*1", "X向水平筋,@150", ""),
+                      行("", "10202", "240;2358;240", "C16", "22*1", "Y向水平筋,@150", ""),
+                      行("", "10000", "1896;", "C12", "8*1", "X向底板面筋,@200", "")},
+                     计算(Of 矩形直边基坑)(Function(f As 基础构件) f.矩形ToolStripMenuItem, Sub(d)
+                                                                                 d.J2.Text = "C12@200"
+                                                                                 d.Button1.PerformClick()
+                                                                             End Sub).Skip(2).Take(3))
     End Sub
 
     <Fact>
@@ -340,5 +356,14 @@ Public Class 基础构件测试
         Assert.Equal(行("JK1<1>件", "3023", "2701;2400;2701;1910", "C20", "17*1", "1#,@150", ""), 四十五(0))
         Assert.Equal(14, 四十五.Where(Function(l) l.Contains("2-")).Count())
         Assert.Equal(行("", "10000", "2660;", "C20", "10*1", "5#,@150", ""), 四十五(四十五.Count - 2))
+        ' ② 为 @200：每根宽出 200×1.414 → 283，沿坡短 200；2121+580-200 = 2501，2400+283 = 2683
+        Dim 二号 = 计算(Of 矩形斜边基坑)(Function(f As 基础构件) f.矩形斜边ToolStripMenuItem,
+                                    Sub(d)
+                                        d.PD.Text = "45°" : d.J2.Text = "C20@200"
+                                        d.Button2.PerformClick()
+                                        d.PD.Text = "60°"
+                                    End Sub)
+        Assert.Equal({行("", "3023", "2501;2683;2501;1769", "C20", "2*1", "2-1#,@200", ""),
+                      行("", "3023", "2301;2966;2301;1628", "C20", "2*1", "2-2#,@200", "")}, 二号.Where(Function(l) l.Contains("2-")).Take(2))
     End Sub
 End Class

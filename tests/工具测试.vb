@@ -1,4 +1,4 @@
-Imports Xunit
+﻿Imports Xunit
 Imports 工具
 
 Public Class 工具测试
@@ -92,6 +92,12 @@ Public Class 工具测试
         ' 600 与 400 各减 50 → 350x550；330-30 → L300
         Assert.Equal("KZ1|12C20|C10|找到：4个|C10 350x550/C10 L300", 框)
         Assert.Equal("add #6 AcDbMText ""KZ1<4>600x600\P12C20\PC10 350x550\PC10 L300"" at (5000,5000,0) width 3000", 记录.First(Function(l) l.StartsWith("add")))
+        ' 选择对象时取消：选择集照样删去，再选一次不出错
+        新图("text 0 0 KZ2")
+        操作(Sub(f)
+               f.Button4.PerformClick()
+               f.Button4.PerformClick()
+           End Sub)
     End Sub
 
     <Fact>

@@ -122,7 +122,7 @@ Public Class 放坡独基A
                     CAD.Acad.arrL.Add(New String() {TextBox26.Text, "3023", FPDJX扎角 & ";" & 上边 & ";" & FPDJX扎角 & ";" & X向底筋直段, FP配筋1(1) & FP配筋1(2), FP分布数量X & "*" & TextBox27.Text, "X向底边筋@" & FP配筋1(3), ""})
                     CAD.Acad.arrL.Add(New String() {ComboBox3.Text & "度", "10400", FPDJX扎角 & ";" & 端部1, FP配筋1(1) & FP配筋1(2), 中筋数量X & "*" & TextBox27.Text, "X向底中筋", ""})
                     CAD.Acad.arrL.Add(New String() {"", "3023", FPDJY扎角 & ";" & 下边 & ";" & FPDJY扎角 & ";" & Y向底筋直段, FP配筋3(1) & FP配筋3(2), FP分布数量Y & "*" & TextBox27.Text, "Y向底边筋@" & FP配筋3(3), ""})
-                    CAD.Acad.arrL.Add(New String() {"", "10004", 下边 & ";" & FPDJY扎角, FP配筋3(1) & FP配筋3(2), 中筋数量Y & "*" & TextBox27.Text, "Y向底中筋", ""})
+                    CAD.Acad.arrL.Add(New String() {"", "10004", 端部2 & ";" & FPDJY扎角, FP配筋3(1) & FP配筋3(2), 中筋数量Y & "*" & TextBox27.Text, "Y向底中筋", ""})
                 End If
             End If
         Else

@@ -90,7 +90,7 @@ Public Class 矩形直边柱墩
         Dim XHJ1 As Integer = 0
         If Val(H2.MText) - shbh(1) >= YJS(2) * MGBS1 Then
             XHJ1 = Val(H1.MText) - shbh(0) + (MGBS1 * YJS(2))
-        ElseIf Val(H2.MText) - shbh(1) < YJS(3) * MGBS1 Then
+        ElseIf Val(H2.MText) - shbh(1) < YJS(2) * MGBS1 Then
             XHJ1 = Val(H1.MText) + Val(H2.MText) - shbh(0) - shbh(1) - (XGDX * XJS(2))
         End If '-----不满足:首根主筋距离（首根主筋离柱边25,绘图z+25)+（（主筋终点-主筋起点x-50)/主筋间距y（y向间距+（（y向直径）/2）+1 
 

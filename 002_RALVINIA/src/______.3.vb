@@ -131,9 +131,9 @@ Public Class 矩形斜边基坑
 
         Dim w1jw1 As Integer = 0
         If PD.Text = "45°" Then
-            w1jw1 = (J1s(3) * 1.414)
+            w1jw1 = (J2s(3) * 1.414)
         ElseIf PD.Text = "60°" Then
-            w1jw1 = (J1s(3) * 1.153)
+            w1jw1 = (J2s(3) * 1.153)
         Else
 
         End If

@@ -297,7 +297,7 @@ Public Class 矩形斜边柱墩
         '布筋角度和长度的判断（下底筋）
         Dim BJJD24 As Integer
         BJJD24 = 0
-        If CDXSZ1Q <= CPSHC1Q Then
+        If CDXXZ1Q <= CPSHC1Q Then
             If PD.Text = "45°" Then
                 BJJD24 = CDXXZ1 / 1.414
             ElseIf PD.Text = "60°" Then

@@ -110,7 +110,7 @@ Public Class 矩形直边基坑
 
         '横向筋
         '横筋排数3
-        Dim 横筋排数3 As Integer = (Val(H1.MText) + Val(H2.MText) - C(0)) / bJ2(3)
+        Dim 横筋排数3 As Integer = (Val(H1.MText) + Val(H2.MText) - C(0)) / bJ1(3)
         Dim 横筋根数3 As Integer = 横筋排数3 * 2
 
         '横筋长

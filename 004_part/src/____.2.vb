@@ -28,6 +28,11 @@ Public Class 暗柱箍筋
         Else
             自定义.Text = a1
         End If
+        ' A zero spacing or diameter would make the Integer counts below throw OverflowException.
+        If Val(规范间距.Text) = 0 Or Val(自定义.Text) = 0 Or Val(非搭接区间距.Text) = 0 Then
+            MsgBox("钢筋直径和间距不能为空或零", MsgBoxStyle.OkOnly, "友情提示!!!")
+            Exit Sub
+        End If
         Dim dajie As Integer '搭接长度
         ' Lap length is diameter × factor × anchorage; the defaults give 14 × 1.4 × 30 = 588.
         dajie = Val(钢筋直径.Text) * Val(系数.Text) * Val(锚固.Text)

@@ -11,13 +11,17 @@ Public Class 框柱箍筋
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' CInt rounds to nearest, so (3000-800)/3/100+1 = 8.33 gives 8; an empty or zero spacing
-        ' makes CInt throw OverflowException.
+        ' CInt rounds to nearest, so (3000-800)/3/100+1 = 8.33 gives 8. An empty or zero spacing
+        ' would make CInt throw OverflowException, so it is refused first.
+        If Val(加密规范.Text) = 0 Or Val(加密区间距.Text) = 0 Or Val(非加密区间距.Text) = 0 Then
+            MsgBox("加密规范和间距不能为空或零", MsgBoxStyle.OkOnly, "友情提示!!!")
+            Exit Sub
+        End If
         Dim a1 As Integer = CInt((Val(层高.Text) - Val(梁高.Text)) / Val(加密规范.Text) / Val(加密区间距.Text) + 1)
         Dim a2 As Integer = CInt(Val(柱长边.Text) / Val(加密区间距.Text) + 1)
         Dim a3, a4, a5, a6 As Integer
         If a1 > a2 Then
-            下加密个数.Text = CStr(a1)
+            下加密个数.Text = CStr(New Integer() {a1, 6}.Max())
         Else
             下加密个数.Text = CStr(a2)
             下加密个数.Text = CStr(New Integer() {a1, a2, 6}.Max())

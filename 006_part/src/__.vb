@@ -15,8 +15,8 @@ Public Class 柱表
         Dim d As Boolean = 连接CAD()
         If d Then
             Dim ss As AcadSelectionSet = Dment.SelectionSets.Add("柱大样")
-            ss.SelectOnScreen()
             Try
+                ss.SelectOnScreen()
                 For Each o As Object In ss
                     '----文字
                     If o.ObjectName = "AcDbText" Then
@@ -242,11 +242,11 @@ Public Class 柱表
                         If n > 0 Then
                             Dim st1 As New Str_Lon
                             ' Text such as "KZ1=4" gives label "KZ1" and count 4, and Val yields 0
-                            ' for a non-numeric count. Duplicates are appended and the list is
-                            ' never cleared, so lookups use the first entry.
+                            ' for a non-numeric count. Each pick goes to the front of the list,
+                            ' so lookups use the latest count picked for a label.
                             st1.Str = Mid(str1, 1, n - 1)
                             st1.Lon = Val(Mid(str1, n + 1))
-                            zList.Add(st1)
+                            zList.Insert(0, st1)
                         End If
                     End If
                 Next
