@@ -68,6 +68,15 @@ Public Class 工具测试
         Assert.Equal("17", 数量)
         Assert.Equal({"delete #1", "delete #2"}, 记录.Where(Function(l) l.StartsWith("delete")))
         Assert.Contains("set #1 ConstantWidth 100", 记录)
+        ' 间距为空时先提示，不去拾取
+        新图("point 0 0", "point 1100 0", "cancel")
+        Dim 提示 As List(Of String) = Nothing
+        记录 = 操作(Sub(f)
+                      f.间距.Text = ""
+                      提示 = 界面.弹窗(Sub() f.Button2.PerformClick())
+                  End Sub)
+        Assert.Equal({"运行错误|间距不能为空或零"}, 提示)
+        Assert.Empty(记录)
     End Sub
 
     <Fact>

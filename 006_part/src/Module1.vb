@@ -76,6 +76,11 @@ Public Module Module1
 
     Sub 拾取数量(ByVal JJ As Long, ByVal Label As Label)
         Dim 数量 As Long, cx As Long
+        ' A zero spacing would make the count below throw OverflowException after the picks.
+        If JJ = 0 Then
+            MsgBox("间距不能为空或零", vbOKOnly, "运行错误")
+            Exit Sub
+        End If
         If 连接CAD() Then
             Dim ob As New ArrayList
             cx = 1
