@@ -3,17 +3,15 @@ Public Class 放坡独基A
         If CAD.Acad.连接CAD = False Then Exit Sub
         Me.WindowState = FormWindowState.Minimized
         Dim 量取底边() As Integer = CAD.Acad.连续量取("", True)
-        Dim 量取底边X() As Integer, Y1 As Integer, ED3 As String, 底边X1 As Integer, ED1 As String, ED2 As String, ED4 As String
         Dim X1 As Integer = Math.Abs(量取底边(0)) : TextBox14.Text = X1 : TextBox22.Text = X1
-        Y1 = Math.Abs(量取底边(1))
-        TextBox18.Text = Y1
-        量取底边X = CAD.Acad.连续量取("", True)
+        TextBox18.Text = Math.Abs(量取底边(1))
+        Dim 量取底边X() As Integer = CAD.Acad.连续量取("", True)
         Dim X2 As Integer = Math.Abs(量取底边X(0)) : TextBox15.Text = X2 : TextBox23.Text = X2
-        底边X1 = Math.Abs(量取底边X(1)) : TextBox19.Text = 底边X1
-        ED2 = CAD.Acad.拾取文字("", 0) : TextBox30.Text = ED2
-        ED4 = CAD.Acad.拾取文字("", 0) : TextBox32.Text = ED4
-        ED3 = CAD.Acad.拾取文字("", 0) : TextBox31.Text = ED3
-        ED1 = CAD.Acad.拾取文字("", 0) : TextBox33.Text = ED1
+        TextBox19.Text = Math.Abs(量取底边X(1))
+        TextBox30.Text = CAD.Acad.拾取文字("", 0)
+        TextBox32.Text = CAD.Acad.拾取文字("", 0)
+        TextBox31.Text = CAD.Acad.拾取文字("", 0)
+        TextBox33.Text = CAD.Acad.拾取文字("", 0)
         CAD.Acad.窗体小化()
         Me.WindowState = FormWindowState.Normal
     End Sub
@@ -206,40 +204,35 @@ Public Class 放坡独基A
     Private Sub Label25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label25.Click
         If CAD.Acad.连接CAD = False Then Exit Sub
         Me.WindowState = FormWindowState.Minimized
-        Dim ED1 As String
-        ED1 = CAD.Acad.拾取文字("", 0) : TextBox26.Text = ED1
+        TextBox26.Text = CAD.Acad.拾取文字("", 0)
         Me.WindowState = FormWindowState.Normal
     End Sub
 
     Private Sub Label29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label29.Click
         If CAD.Acad.连接CAD = False Then Exit Sub
         Me.WindowState = FormWindowState.Minimized
-        Dim ED1 As String
-        ED1 = CAD.Acad.拾取文字("", 0) : TextBox30.Text = ED1
+        TextBox30.Text = CAD.Acad.拾取文字("", 0)
         Me.WindowState = FormWindowState.Normal
     End Sub
 
     Private Sub Label30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label30.Click
         If CAD.Acad.连接CAD = False Then Exit Sub
         Me.WindowState = FormWindowState.Minimized
-        Dim ED1 As String
-        ED1 = CAD.Acad.拾取文字("", 0) : TextBox31.Text = ED1
+        TextBox31.Text = CAD.Acad.拾取文字("", 0)
         Me.WindowState = FormWindowState.Normal
     End Sub
 
     Private Sub Label31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label31.Click
         If CAD.Acad.连接CAD = False Then Exit Sub
         Me.WindowState = FormWindowState.Minimized
-        Dim ED1 As String
-        ED1 = CAD.Acad.拾取文字("", 0) : TextBox32.Text = ED1
+        TextBox32.Text = CAD.Acad.拾取文字("", 0)
         Me.WindowState = FormWindowState.Normal
     End Sub
 
     Private Sub Label32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label32.Click
         If CAD.Acad.连接CAD = False Then Exit Sub
         Me.WindowState = FormWindowState.Minimized
-        Dim ED1 As String
-        ED1 = CAD.Acad.拾取文字("", 0) : TextBox33.Text = ED1
+        TextBox33.Text = CAD.Acad.拾取文字("", 0)
         Me.WindowState = FormWindowState.Normal
     End Sub
 End Class
