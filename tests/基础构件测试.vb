@@ -67,9 +67,9 @@ Public Class 基础构件测试
         For Each 项 As Func(Of 基础构件, ToolStripMenuItem) In {
                 Function(f As 基础构件) f.计算设置ToolStripMenuItem, Function(f As 基础构件) f.矩形承台ToolStripMenuItem,
                 Function(f As 基础构件) f.单桩承台ToolStripMenuItem, Function(f As 基础构件) f.两桩承台ToolStripMenuItem,
-                Function(f As 基础构件) f.关于软件ToolStripMenuItem, Function(f As 基础构件) f.矩形斜边ToolStripMenuItem1,
+                Function(f As 基础构件) f.矩形直边柱墩ToolStripMenuItem, Function(f As 基础构件) f.矩形斜边ToolStripMenuItem1,
                 Function(f As 基础构件) f.矩形ToolStripMenuItem, Function(f As 基础构件) f.矩形斜边ToolStripMenuItem,
-                Function(f As 基础构件) f.关于软件ToolStripMenuItem1}
+                Function(f As 基础构件) f.关于软件ToolStripMenuItem}
             打开的.Add(点菜单(项).Single())
         Next
         Assert.Equal({"计算设置", "矩形承台", "单桩承台", "两桩承台", "矩形直边柱墩计算", "矩形斜边柱墩计算", "矩形直边基坑计算", "矩形斜边基坑计算", "关于 基础构件"}, 打开的)
@@ -181,7 +181,7 @@ Public Class 基础构件测试
                                                                                 d.J5.Text = "A6@200"
                                                                                 d.Button1.PerformClick()
                                                                             End Sub)
-        计算(Of 矩形直边柱墩)(Function(f As 基础构件) f.关于软件ToolStripMenuItem, Sub(d)
+        计算(Of 矩形直边柱墩)(Function(f As 基础构件) f.矩形直边柱墩ToolStripMenuItem, Sub(d)
                                                                                   d.XJ.Text = "C28@200"
                                                                                   d.SPJ.Text = "C14@200"
                                                                                   d.Button1.PerformClick()
@@ -205,7 +205,7 @@ Public Class 基础构件测试
                                                                  读(CType(f, 两桩承台).J1)
                                                                  读(CType(f, 两桩承台).J5)
                                                              End Sub)
-        点菜单(Function(f As 基础构件) f.关于软件ToolStripMenuItem, Sub(f)
+        点菜单(Function(f As 基础构件) f.矩形直边柱墩ToolStripMenuItem, Sub(f)
                                                                  读(CType(f, 矩形直边柱墩).XJ)
                                                                  读(CType(f, 矩形直边柱墩).SPJ)
                                                              End Sub)
@@ -224,14 +224,14 @@ Public Class 基础构件测试
                       行("", "10202", "1675;3900;1675", "C25", "20*1", "Y底筋,@150", ""),
                       行("", "10202", "180;2840;180", "C12", "10*1", "X向水平筋,@200", ""),
                       行("", "10202", "180;3840;180", "C12", "10*1", "Y向水平筋,@200", "")},
-                     计算(Of 矩形直边柱墩)(Function(f As 基础构件) f.关于软件ToolStripMenuItem, Sub(d) d.Button1.PerformClick()))
+                     计算(Of 矩形直边柱墩)(Function(f As 基础构件) f.矩形直边柱墩ToolStripMenuItem, Sub(d) d.Button1.PerformClick()))
     End Sub
 
     <Fact>
     Sub 矩形直边柱墩隔一弯折时模式1与模式2各出两行()
         Dim 模式1 As List(Of String) = Nothing, 模式2 As List(Of String) = Nothing
         ' X 向 (3400-100)/180+1 → 19 根，分作 10 与 9
-        Dim 柱墩 = Function() 计算(Of 矩形直边柱墩)(Function(f As 基础构件) f.关于软件ToolStripMenuItem,
+        Dim 柱墩 = Function() 计算(Of 矩形直边柱墩)(Function(f As 基础构件) f.矩形直边柱墩ToolStripMenuItem,
                                           Sub(d)
                                               d.GJMC.Text = "ZD7" : d.L1.Text = "2600*3400" : d.H1.MText = "900" : d.H2.MText = "800"
                                               d.XJ.Text = "C22@180" : d.YJ.Text = "C20@160" : d.SPJ.Text = "C10@150" : d.GJSL.Text = "2"

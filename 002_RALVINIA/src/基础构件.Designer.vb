@@ -34,17 +34,17 @@ Partial Class 基础构件
         Me.基坑ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.矩形ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.矩形斜边ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.关于ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.关于软件ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.柱墩ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.矩形直边柱墩ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.矩形斜边ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.帮助ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.关于软件ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.关于软件ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.功能ToolStripMenuItem, Me.基础ToolStripMenuItem, Me.基坑ToolStripMenuItem, Me.关于ToolStripMenuItem, Me.帮助ToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.功能ToolStripMenuItem, Me.基础ToolStripMenuItem, Me.基坑ToolStripMenuItem, Me.柱墩ToolStripMenuItem, Me.帮助ToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(319, 25)
@@ -124,19 +124,19 @@ Partial Class 基础构件
         Me.矩形斜边ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.矩形斜边ToolStripMenuItem.Text = "矩形斜边"
         '
-        '关于ToolStripMenuItem
+        '柱墩ToolStripMenuItem
         '
-        Me.关于ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.关于软件ToolStripMenuItem, Me.矩形斜边ToolStripMenuItem1})
-        Me.关于ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("关于ToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.关于ToolStripMenuItem.Name = "关于ToolStripMenuItem"
-        Me.关于ToolStripMenuItem.Size = New System.Drawing.Size(60, 21)
-        Me.关于ToolStripMenuItem.Text = "柱墩"
+        Me.柱墩ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.矩形直边柱墩ToolStripMenuItem, Me.矩形斜边ToolStripMenuItem1})
+        Me.柱墩ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("柱墩ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.柱墩ToolStripMenuItem.Name = "柱墩ToolStripMenuItem"
+        Me.柱墩ToolStripMenuItem.Size = New System.Drawing.Size(60, 21)
+        Me.柱墩ToolStripMenuItem.Text = "柱墩"
         '
-        '关于软件ToolStripMenuItem
+        '矩形直边柱墩ToolStripMenuItem
         '
-        Me.关于软件ToolStripMenuItem.Name = "关于软件ToolStripMenuItem"
-        Me.关于软件ToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
-        Me.关于软件ToolStripMenuItem.Text = "矩形直边"
+        Me.矩形直边柱墩ToolStripMenuItem.Name = "矩形直边柱墩ToolStripMenuItem"
+        Me.矩形直边柱墩ToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
+        Me.矩形直边柱墩ToolStripMenuItem.Text = "矩形直边"
         '
         '矩形斜边ToolStripMenuItem1
         '
@@ -146,18 +146,18 @@ Partial Class 基础构件
         '
         '帮助ToolStripMenuItem
         '
-        Me.帮助ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.关于软件ToolStripMenuItem1})
+        Me.帮助ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.关于软件ToolStripMenuItem})
         Me.帮助ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("帮助ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.帮助ToolStripMenuItem.Name = "帮助ToolStripMenuItem"
         Me.帮助ToolStripMenuItem.Size = New System.Drawing.Size(60, 21)
         Me.帮助ToolStripMenuItem.Text = "帮助"
         '
-        '关于软件ToolStripMenuItem1
+        '关于软件ToolStripMenuItem
         '
-        Me.关于软件ToolStripMenuItem1.Image = CType(ComponentResourceManager.GetObject("关于软件ToolStripMenuItem1.Image"), System.Drawing.Image)
-        Me.关于软件ToolStripMenuItem1.Name = "关于软件ToolStripMenuItem1"
-        Me.关于软件ToolStripMenuItem1.Size = New System.Drawing.Size(124, 22)
-        Me.关于软件ToolStripMenuItem1.Text = "关于软件"
+        Me.关于软件ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("关于软件ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.关于软件ToolStripMenuItem.Name = "关于软件ToolStripMenuItem"
+        Me.关于软件ToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
+        Me.关于软件ToolStripMenuItem.Text = "关于软件"
         '
         '基础构件
         '
@@ -189,11 +189,11 @@ Partial Class 基础构件
     Friend WithEvents 两桩承台ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 基坑ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 矩形ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 关于ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 关于软件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 柱墩ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 矩形直边柱墩ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 矩形斜边ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 矩形斜边ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 帮助ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 关于软件ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 关于软件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -29,7 +29,7 @@ Public Class 基础构件
     ''' Runs when the form loads, before any menu item can be clicked, so every dialog opened later
     ''' finds the list already prepared.
     ''' </summary>
-    Private Sub 简用基础构件计算工具_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub 基础构件_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         料表.SetNew()
     End Sub
 
@@ -37,11 +37,7 @@ Public Class 基础构件
         两桩承台.ShowDialog()
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this item sits under the 柱墩 menu with text 矩形直边, so it opens the
-    ''' straight-sided pedestal dialog. The about box hangs off 关于软件ToolStripMenuItem1.
-    ''' </summary>
-    Private Sub 关于软件ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 关于软件ToolStripMenuItem.Click
+    Private Sub 矩形直边柱墩ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 矩形直边柱墩ToolStripMenuItem.Click
         矩形直边柱墩.ShowDialog()
     End Sub
 
@@ -49,7 +45,7 @@ Public Class 基础构件
         矩形直边基坑.ShowDialog()
     End Sub
 
-    Private Sub 关于软件ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 关于软件ToolStripMenuItem1.Click
+    Private Sub 关于软件ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 关于软件ToolStripMenuItem.Click
         关于.ShowDialog()
     End Sub
 
