@@ -22,7 +22,7 @@ Partial Class 基础构件
     '不要使用代码编辑器修改它。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim ComponentResourceManager As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(基础构件))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(基础构件))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.功能ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.计算设置ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -54,21 +54,21 @@ Partial Class 基础构件
         '功能ToolStripMenuItem
         '
         Me.功能ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.计算设置ToolStripMenuItem, Me.退出ToolStripMenuItem})
-        Me.功能ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("功能ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.功能ToolStripMenuItem.Image = CType(resources.GetObject("功能ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.功能ToolStripMenuItem.Name = "功能ToolStripMenuItem"
         Me.功能ToolStripMenuItem.Size = New System.Drawing.Size(60, 21)
         Me.功能ToolStripMenuItem.Text = "功能"
         '
         '计算设置ToolStripMenuItem
         '
-        Me.计算设置ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("计算设置ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.计算设置ToolStripMenuItem.Image = CType(resources.GetObject("计算设置ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.计算设置ToolStripMenuItem.Name = "计算设置ToolStripMenuItem"
         Me.计算设置ToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
         Me.计算设置ToolStripMenuItem.Text = "计算设置"
         '
         '退出ToolStripMenuItem
         '
-        Me.退出ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("退出ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.退出ToolStripMenuItem.Image = CType(resources.GetObject("退出ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.退出ToolStripMenuItem.Name = "退出ToolStripMenuItem"
         Me.退出ToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
         Me.退出ToolStripMenuItem.Text = "退出"
@@ -76,28 +76,28 @@ Partial Class 基础构件
         '基础ToolStripMenuItem
         '
         Me.基础ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.矩形承台ToolStripMenuItem, Me.单桩承台ToolStripMenuItem, Me.两桩承台ToolStripMenuItem})
-        Me.基础ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("基础ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.基础ToolStripMenuItem.Image = CType(resources.GetObject("基础ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.基础ToolStripMenuItem.Name = "基础ToolStripMenuItem"
         Me.基础ToolStripMenuItem.Size = New System.Drawing.Size(60, 21)
         Me.基础ToolStripMenuItem.Text = "基础"
         '
         '矩形承台ToolStripMenuItem
         '
-        Me.矩形承台ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("矩形承台ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.矩形承台ToolStripMenuItem.Image = CType(resources.GetObject("矩形承台ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.矩形承台ToolStripMenuItem.Name = "矩形承台ToolStripMenuItem"
         Me.矩形承台ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.矩形承台ToolStripMenuItem.Text = "矩形承台"
         '
         '单桩承台ToolStripMenuItem
         '
-        Me.单桩承台ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("单桩承台ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.单桩承台ToolStripMenuItem.Image = CType(resources.GetObject("单桩承台ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.单桩承台ToolStripMenuItem.Name = "单桩承台ToolStripMenuItem"
         Me.单桩承台ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.单桩承台ToolStripMenuItem.Text = "单桩承台"
         '
         '两桩承台ToolStripMenuItem
         '
-        Me.两桩承台ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("两桩承台ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.两桩承台ToolStripMenuItem.Image = CType(resources.GetObject("两桩承台ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.两桩承台ToolStripMenuItem.Name = "两桩承台ToolStripMenuItem"
         Me.两桩承台ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.两桩承台ToolStripMenuItem.Text = "两桩承台"
@@ -105,21 +105,21 @@ Partial Class 基础构件
         '基坑ToolStripMenuItem
         '
         Me.基坑ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.矩形ToolStripMenuItem, Me.矩形斜边ToolStripMenuItem})
-        Me.基坑ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("基坑ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.基坑ToolStripMenuItem.Image = CType(resources.GetObject("基坑ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.基坑ToolStripMenuItem.Name = "基坑ToolStripMenuItem"
         Me.基坑ToolStripMenuItem.Size = New System.Drawing.Size(60, 21)
         Me.基坑ToolStripMenuItem.Text = "基坑"
         '
         '矩形ToolStripMenuItem
         '
-        Me.矩形ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("矩形ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.矩形ToolStripMenuItem.Image = CType(resources.GetObject("矩形ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.矩形ToolStripMenuItem.Name = "矩形ToolStripMenuItem"
         Me.矩形ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.矩形ToolStripMenuItem.Text = "矩形直边"
         '
         '矩形斜边ToolStripMenuItem
         '
-        Me.矩形斜边ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("矩形斜边ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.矩形斜边ToolStripMenuItem.Image = CType(resources.GetObject("矩形斜边ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.矩形斜边ToolStripMenuItem.Name = "矩形斜边ToolStripMenuItem"
         Me.矩形斜边ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.矩形斜边ToolStripMenuItem.Text = "矩形斜边"
@@ -127,7 +127,7 @@ Partial Class 基础构件
         '柱墩ToolStripMenuItem
         '
         Me.柱墩ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.矩形直边柱墩ToolStripMenuItem, Me.矩形斜边ToolStripMenuItem1})
-        Me.柱墩ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("柱墩ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.柱墩ToolStripMenuItem.Image = CType(resources.GetObject("柱墩ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.柱墩ToolStripMenuItem.Name = "柱墩ToolStripMenuItem"
         Me.柱墩ToolStripMenuItem.Size = New System.Drawing.Size(60, 21)
         Me.柱墩ToolStripMenuItem.Text = "柱墩"
@@ -147,14 +147,14 @@ Partial Class 基础构件
         '帮助ToolStripMenuItem
         '
         Me.帮助ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.关于软件ToolStripMenuItem})
-        Me.帮助ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("帮助ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.帮助ToolStripMenuItem.Image = CType(resources.GetObject("帮助ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.帮助ToolStripMenuItem.Name = "帮助ToolStripMenuItem"
         Me.帮助ToolStripMenuItem.Size = New System.Drawing.Size(60, 21)
         Me.帮助ToolStripMenuItem.Text = "帮助"
         '
         '关于软件ToolStripMenuItem
         '
-        Me.关于软件ToolStripMenuItem.Image = CType(ComponentResourceManager.GetObject("关于软件ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.关于软件ToolStripMenuItem.Image = CType(resources.GetObject("关于软件ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.关于软件ToolStripMenuItem.Name = "关于软件ToolStripMenuItem"
         Me.关于软件ToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
         Me.关于软件ToolStripMenuItem.Text = "关于软件"
@@ -167,7 +167,7 @@ Partial Class 基础构件
         Me.Controls.Add(Me.MenuStrip1)
         Me.Font = New System.Drawing.Font("楷体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
-        Me.Icon = CType(ComponentResourceManager.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximumSize = New System.Drawing.Size(325, 65)
         Me.MinimumSize = New System.Drawing.Size(325, 65)
         Me.Name = "基础构件"
