@@ -306,7 +306,7 @@ Public Class 两桩承台
 
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub 两桩承台_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         Dim 数据文件1 As New 新料表.数据文件("J1.dat", True)
         Dim CMB As New List(Of String)
@@ -349,7 +349,7 @@ Public Class 两桩承台
         数据文件5.保存("J5.dat", True)
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub 两桩承台_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim 数据文件1 As New 新料表.数据文件("J1.dat", True)
         Dim CMB As List(Of String) = 数据文件1.GetValue("目录", Nothing)
         If Not CMB Is Nothing Then

@@ -460,7 +460,7 @@ Public Class 矩形斜边基坑
         End If
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub 矩形斜边基坑_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Each combo's list is saved under key "目录" in its own file, J11.dat to J66.dat. Load
         ' reads the same key and file names, so both sides must change together.
         Dim 数据 As New 数据文件("J11.dat", True)
@@ -510,7 +510,7 @@ Public Class 矩形斜边基坑
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub 矩形斜边基坑_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim 数据 As New 数据文件("J11.dat", True)
         ' A missing list comes back as Nothing and is skipped. The combo then keeps only its
         ' designer text.

@@ -429,8 +429,8 @@ Public Class 矩形斜边柱墩
         If YJ.Items.Count > 20 Then YJ.Items.RemoveAt(20)
     End Sub
 
-    Private Sub Form1_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' The lists are kept under key "目录" in XJ1.dat and YJ1.dat and read back in Form1_Load.
+    Private Sub 矩形斜边柱墩_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' The lists are kept under key "目录" in XJ1.dat and YJ1.dat and read back in 矩形斜边柱墩_Load.
         ' The designer gives these boxes no items of their own.
         Dim data As New 新料表.数据文件("XJ1.dat", True)
         Dim list As New List(Of String)
@@ -449,7 +449,7 @@ Public Class 矩形斜边柱墩
         data1.保存("YJ1.dat", True)
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub 矩形斜边柱墩_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Loaded items are appended. When no list comes back, the box keeps only its default text.
         Dim data As New 新料表.数据文件("XJ1.dat", True)
         Dim dataList As List(Of String) = data.GetValue("目录", Nothing)

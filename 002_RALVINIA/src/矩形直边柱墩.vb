@@ -239,8 +239,8 @@ Public Class 矩形直边柱墩
 
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Saved under "目录" in the same files Form1_Load reads; names and key must stay in step.
+    Private Sub 矩形直边柱墩_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Saved under "目录" in the same files 矩形直边柱墩_Load reads; names and key must stay in step.
         Dim Dat As New 数据文件("XJ.dat", True)
         Dim StrList As New List(Of String)
         For Each s As String In XJ.Items
@@ -267,7 +267,7 @@ Public Class 矩形直边柱墩
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub 矩形直边柱墩_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Dim Dat As New 数据文件("XJ.dat", True)
         ' A missing list comes back as Nothing and leaves the box empty.
