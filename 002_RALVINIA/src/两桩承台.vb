@@ -288,8 +288,8 @@ Public Class 两桩承台
         Dim 高度 As Integer() = 逐一量取("", True)
         YL.MText = 高度(0)
 
-        Dim GJMC你 As String = 拾取文字("", 3)
-        GJMC.Text = GJMC你
+        Dim 构件名称 As String = 拾取文字("", 3)
+        GJMC.Text = 构件名称
         Dim 底筋 As String = 拾取文字("", 3)
         J1.Text = 底筋
         Dim 外箍 As String = 拾取文字("", 3)
