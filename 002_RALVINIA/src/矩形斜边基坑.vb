@@ -319,9 +319,9 @@ Public Class 矩形斜边基坑
         ' slanted spacing across and shorter by one spacing along the slope.
         For xh As Integer = 1 To sbtj1
             If ts2 <= dt Then
-                arrL.Add({If(xh = 1, "", ""), "3023", p2 & ";" & p1 & ";" & p2 & ";" & w11, J2s(1) & J2s(2), 2 & "*" & sl, "2-" & n2 & "#,@" & J2s(3), ""})
+                arrL.Add({"", "3023", p2 & ";" & p1 & ";" & p2 & ";" & w11, J2s(1) & J2s(2), 2 & "*" & sl, "2-" & n2 & "#,@" & J2s(3), ""})
             Else
-                arrL.Add({If(xh = 1, "", ""), "5012", w2 & ";" & w22jw2 & ";" & p1 & ";" & w22jw2 & ";" & w2 & ";" & w12, J2s(1) & J2s(2), 2 & "*" & sl, "2-" & n2 & "#,@" & J2s(3), ""})
+                arrL.Add({"", "5012", w2 & ";" & w22jw2 & ";" & p1 & ";" & w22jw2 & ";" & w2 & ";" & w12, J2s(1) & J2s(2), 2 & "*" & sl, "2-" & n2 & "#,@" & J2s(3), ""})
             End If
             n2 = n2 + 1
             p1 = p1 + w1jw1
@@ -339,9 +339,9 @@ Public Class 矩形斜边基坑
 
         For xh As Integer = 1 To j2tj1
             If ts4 <= dt Then
-                arrL.Add({If(xh = 1, "", ""), "3023", p4 & ";" & p3 & ";" & p4 & ";" & w31, J4s(1) & J4s(2), 2 & "*" & sl, "4-" & n4 & "#,@" & J4s(3), ""})
+                arrL.Add({"", "3023", p4 & ";" & p3 & ";" & p4 & ";" & w31, J4s(1) & J4s(2), 2 & "*" & sl, "4-" & n4 & "#,@" & J4s(3), ""})
             Else
-                arrL.Add({If(xh = 1, "", ""), "5012", w4 & ";" & w33jw3 & ";" & p3 & ";" & w33jw3 & ";" & w4 & ";" & w32, J4s(1) & J4s(2), 2 & "*" & sl, "4-" & n4 & "#,@" & J4s(3), ""})
+                arrL.Add({"", "5012", w4 & ";" & w33jw3 & ";" & p3 & ";" & w33jw3 & ";" & w4 & ";" & w32, J4s(1) & J4s(2), 2 & "*" & sl, "4-" & n4 & "#,@" & J4s(3), ""})
             End If
             n4 = n4 + 1
             p3 = p3 + w4jw4

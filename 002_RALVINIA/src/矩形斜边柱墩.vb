@@ -345,9 +345,9 @@ Public Class 矩形斜边柱墩
         For n1 As Integer = 1 To JSJSBJ1
             ' CDXSZ1H holds the same value as CDXSZ1Q, so this matches the bottom-bar test.
             If CDXSZ1H <= CPSHC1Q Then
-                CAD.Acad.arrL.Add(New String() {If(n1 = 1, "", ""), "3023", CDXSZ1 & ";" & CDSSX11 & ";" & CDXSZ1 & ";" & BJJD11, XJ1(1) & XJ1(2), "2*" & SL, "X向斜边," & SLX1 & "#,@" & XJ1(3), ""})
+                CAD.Acad.arrL.Add(New String() {"", "3023", CDXSZ1 & ";" & CDSSX11 & ";" & CDXSZ1 & ";" & BJJD11, XJ1(1) & XJ1(2), "2*" & SL, "X向斜边," & SLX1 & "#,@" & XJ1(3), ""})
             Else
-                CAD.Acad.arrL.Add(New String() {If(n1 = 1, "", ""), "5012", WG1 & ";" & BJPK1 & ";" & CDSSX11 & ";" & BJPK1 & ";" & WG1 & ";" & BJJD11, XJ1(1) & XJ1(2), "2*" & SL, "X向斜边," & SLX1 & "#,@" & XJ1(3), ""})
+                CAD.Acad.arrL.Add(New String() {"", "5012", WG1 & ";" & BJPK1 & ";" & CDSSX11 & ";" & BJPK1 & ";" & WG1 & ";" & BJJD11, XJ1(1) & XJ1(2), "2*" & SL, "X向斜边," & SLX1 & "#,@" & XJ1(3), ""})
             End If
             ' On each step the bar body grows by one sloped spacing, while the legs and angle
             ' value shrink by one spacing. Every step lists 2 × SL bars.
@@ -389,9 +389,9 @@ Public Class 矩形斜边柱墩
         'Y向斜边
         For n2 As Integer = 1 To YJSDS
             If CDXXZ1H <= CPSHC1Q Then
-                CAD.Acad.arrL.Add(New String() {If(n2 = 1, "", ""), "3023", CDXXZ1 & ";" & CDXYS2211 & ";" & CDXXZ1 & ";" & BJJD24, YJ1(1) & YJ1(2), "2*" & SL, "Y向斜边," & XX1 & "#,@" & YJ1(3), ""})
+                CAD.Acad.arrL.Add(New String() {"", "3023", CDXXZ1 & ";" & CDXYS2211 & ";" & CDXXZ1 & ";" & BJJD24, YJ1(1) & YJ1(2), "2*" & SL, "Y向斜边," & XX1 & "#,@" & YJ1(3), ""})
             Else
-                CAD.Acad.arrL.Add(New String() {If(n2 = 1, "", ""), "5012", WG2 & ";" & CDXYS2 & ";" & CDXYS2211 & ";" & CDXYS2 & ";" & WG2 & ";" & BJJD24, YJ1(1) & YJ1(2), "2*" & SL, "Y向斜边," & XX1 & "#,@" & YJ1(3), ""})
+                CAD.Acad.arrL.Add(New String() {"", "5012", WG2 & ";" & CDXYS2 & ";" & CDXYS2211 & ";" & CDXYS2 & ";" & WG2 & ";" & BJJD24, YJ1(1) & YJ1(2), "2*" & SL, "Y向斜边," & XX1 & "#,@" & YJ1(3), ""})
             End If
             XX1 = XX1 + 1
             CDXYS2211 = CDXYS2211 + CPXZ11
@@ -483,7 +483,7 @@ Public Class 矩形斜边柱墩
 
 
             If 新料表.InCAD.连接CAD Then
-                Dim point2 As Double() = New Double(10 - 1) {}
+                Dim point2 As Double() = New Double(9) {}
                 point2(0) = 0.0
                 point2(1) = 0.0
                 point2(2) = 1000.0
