@@ -173,8 +173,8 @@ Public Class 矩形斜边基坑
 
 
 
-        ' This count of stepped ② bars rounds to Integer. If it is below 1, the loop at 786 adds
-        ' no rows.
+        ' This count of stepped ② bars rounds to Integer. If it is below 1, the loop that writes the
+        ' 2-n rows adds none.
         Dim sbtj1 As Integer = (hg - sbhcs(0)) / J2s(3)
         Dim ssjw1 As Single = 0
         If PD.Text = "45°" Then
@@ -283,8 +283,8 @@ Public Class 矩形斜边基坑
         Else
         End If
         Dim B10 As Integer = 0
-        ' This test must stay identical to the one at 820. B10 is computed for the straight row or
-        ' the hooked row, and the two must match.
+        ' This test must stay identical to the one that writes the 5# row. B10 is computed for the
+        ' straight row or the hooked row, and the two must match.
         If H10 + Val(B2.Text) - bhcs(0) >= ts5 Then
             B10 = Val(B3.Text) + 2 * ts5
         Else
@@ -301,7 +301,7 @@ Public Class 矩形斜边基坑
         Else
         End If
         Dim B20 As Integer = 0
-        ' This test mirrors the one at 825 in the same way that 761 mirrors 820.
+        ' This test must stay identical to the one that writes the 6# row, as B10's does for 5#.
         If H20 + Val(H2.Text) - bhcs(0) >= ts6 Then
             B20 = Val(H3.Text) + 2 * ts6
         Else

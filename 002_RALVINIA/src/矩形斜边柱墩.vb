@@ -147,7 +147,7 @@ Public Class 矩形斜边柱墩
         Dim JGSL2 As Integer
         JGSL2 = 0
         ' Two or three bar diameters come off the combined height depending on GJCC. The X sloped
-        ' width at 430 always takes two.
+        ' width CPSD11 always takes two.
         If 计算设置.GJCC.Checked = True Then
             JGSL2 = 3
         Else
