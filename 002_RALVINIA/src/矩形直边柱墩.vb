@@ -23,9 +23,9 @@ Public Class 矩形直边柱墩
         Dim shbh As String() = ShBHC.Split("+"c)
         Dim DTK1 As Integer = Val(计算设置.DTKJ.Text) '定位钢筋 BHC + DTK
         '主筋
-        Dim XJS() As String = acad.钢筋数组(XJ.Text)
-        Dim YJS() As String = acad.钢筋数组(YJ.Text)
-        Dim SPJS() As String = acad.钢筋数组(SPJ.Text)
+        Dim XJS() As String = Acad.钢筋数组(XJ.Text)
+        Dim YJS() As String = Acad.钢筋数组(YJ.Text)
+        Dim SPJS() As String = Acad.钢筋数组(SPJ.Text)
         ' Must be written as size*size; without the '*', L1JS(1) throws.
         Dim L1JS() As String = L1.Text.Split("*"c) '截面宽度高度
         Dim MGBS1 As Integer = Val(计算设置.MGBS.Text) '末根间距
@@ -120,60 +120,60 @@ Public Class 矩形直边柱墩
                     ' Only the first row carries the member name. Each row holds the name, shape
                     ' code, ';'-joined segment lengths, grade with diameter, count times GJSL
                     ' members, and a remark.
-                    acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "10202", HJ1 & ";" & HXGJ3 & ";" & HJ1, XJS(1) & XJS(2), CBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
-                    acad.arrL.Add({"", "10202", HK1 & ";" & HXGJ3 & ";" & HK1, XJS(1) & XJS(2), DBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
+                    Acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "10202", HJ1 & ";" & HXGJ3 & ";" & HJ1, XJS(1) & XJS(2), CBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
+                    Acad.arrL.Add({"", "10202", HK1 & ";" & HXGJ3 & ";" & HK1, XJS(1) & XJS(2), DBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
 
                 Else
-                    acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "5015", HJ2 & ";" & HJ1 & ";" & HXGJ3 & ";" & HJ1 & ";" & HJ2, XJS(1) & XJS(2), CBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
-                    acad.arrL.Add({"", "10202", HK1 & ";" & HXGJ3 & ";" & HK1, XJS(1) & XJS(2), DBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
+                    Acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "5015", HJ2 & ";" & HJ1 & ";" & HXGJ3 & ";" & HJ1 & ";" & HJ2, XJS(1) & XJS(2), CBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
+                    Acad.arrL.Add({"", "10202", HK1 & ";" & HXGJ3 & ";" & HK1, XJS(1) & XJS(2), DBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
                 End If
 
 
                 If Val(H2.MText) - abh(1) >= MGBS1 * YJS(2) Then
-                    acad.arrL.Add({"", "10202", XHJ1 & ";" & XHXGJ & ";" & XHJ1, YJS(1) & YJS(2), XDBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
-                    acad.arrL.Add({"", "10202", XHK1 & ";" & XHXGJ & ";" & XHK1, YJS(1) & YJS(2), XCBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
+                    Acad.arrL.Add({"", "10202", XHJ1 & ";" & XHXGJ & ";" & XHJ1, YJS(1) & YJS(2), XDBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
+                    Acad.arrL.Add({"", "10202", XHK1 & ";" & XHXGJ & ";" & XHK1, YJS(1) & YJS(2), XCBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
                 Else
-                    acad.arrL.Add({"", "5015", XHJ2 & ";" & XHJ1 & ";" & XHXGJ & ";" & XHJ1 & ";" & XHJ2, YJS(1) & YJS(2), XDBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
-                    acad.arrL.Add({"", "10202", XHK1 & ";" & XHXGJ & ";" & XHK1, YJS(1) & YJS(2), XCBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
+                    Acad.arrL.Add({"", "5015", XHJ2 & ";" & XHJ1 & ";" & XHXGJ & ";" & XHJ1 & ";" & XHJ2, YJS(1) & YJS(2), XDBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
+                    Acad.arrL.Add({"", "10202", XHK1 & ";" & XHXGJ & ";" & XHK1, YJS(1) & YJS(2), XCBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
 
                 End If
 
             End If
             If 计算设置.MS2.Checked = True Then
                 If Val(H2.MText) - abh(1) >= MGBS1 * XJS(2) Then
-                    acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "10200", HJ1 & ";" & HXGJ3 & "", XJS(1) & XJS(2), CBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
-                    acad.arrL.Add({"", "10002", HXGJ3 & ";" & HJ1 & "", XJS(1) & XJS(2), DBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
+                    Acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "10200", HJ1 & ";" & HXGJ3 & "", XJS(1) & XJS(2), CBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
+                    Acad.arrL.Add({"", "10002", HXGJ3 & ";" & HJ1 & "", XJS(1) & XJS(2), DBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
 
                 Else
-                    acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "10008", HXGJ3 & ";" & HJ1 & ";" & HJ2 & "", XJS(1) & XJS(2), CBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
-                    acad.arrL.Add({"", "10800", HJ2 & ";" & HJ1 & ";" & HXGJ3 & "", XJS(1) & XJS(2), DBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
+                    Acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "10008", HXGJ3 & ";" & HJ1 & ";" & HJ2 & "", XJS(1) & XJS(2), CBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
+                    Acad.arrL.Add({"", "10800", HJ2 & ";" & HJ1 & ";" & HXGJ3 & "", XJS(1) & XJS(2), DBGJZS & "*" & GJSL.Text, "X底筋,间隔布筋，@" & XJS(3) * 2, ""})
 
                 End If
 
                 If Val(H2.MText) - abh(1) >= MGBS1 * YJS(2) Then
-                    acad.arrL.Add({"", "10200", XHJ1 & ";" & XHXGJ & "", YJS(1) & YJS(2), XDBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
-                    acad.arrL.Add({"", "10002", XHXGJ & ";" & XHJ1 & "", YJS(1) & YJS(2), XCBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
+                    Acad.arrL.Add({"", "10200", XHJ1 & ";" & XHXGJ & "", YJS(1) & YJS(2), XDBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
+                    Acad.arrL.Add({"", "10002", XHXGJ & ";" & XHJ1 & "", YJS(1) & YJS(2), XCBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
                 Else
-                    acad.arrL.Add({"", "10008", XHXGJ & ";" & XHJ1 & ";" & XHJ2 & "", YJS(1) & YJS(2), XDBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
-                    acad.arrL.Add({"", "10800", XHJ2 & ";" & XHJ1 & ";" & XHXGJ & "", YJS(1) & YJS(2), XCBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
+                    Acad.arrL.Add({"", "10008", XHXGJ & ";" & XHJ1 & ";" & XHJ2 & "", YJS(1) & YJS(2), XDBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
+                    Acad.arrL.Add({"", "10800", XHJ2 & ";" & XHJ1 & ";" & XHXGJ & "", YJS(1) & YJS(2), XCBGJZS & "*" & GJSL.Text, "Y底筋,间隔布筋，@" & YJS(3) * 2, ""})
 
                 End If
             End If
 
         Else
             If Val(H2.MText) - abh(1) >= MGBS1 * XJS(2) Then
-                acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "10202", HJ1 & ";" & HXGJ3 & ";" & HJ1, XJS(1) & XJS(2), HXGJZS & "*" & GJSL.Text, "X底筋,@" & XJS(3), ""})
+                Acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "10202", HJ1 & ";" & HXGJ3 & ";" & HJ1, XJS(1) & XJS(2), HXGJZS & "*" & GJSL.Text, "X底筋,@" & XJS(3), ""})
 
             Else
-                acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "5015", HJ2 & ";" & HJ1 & ";" & HXGJ3 & ";" & HJ1 & ";" & HJ2, XJS(1) & XJS(2), HXGJZS & "*" & GJSL.Text, "X底筋,@" & XJS(3), ""})
+                Acad.arrL.Add({GJMC.Text & "<" & GJSL.Text & ">件", "5015", HJ2 & ";" & HJ1 & ";" & HXGJ3 & ";" & HJ1 & ";" & HJ2, XJS(1) & XJS(2), HXGJZS & "*" & GJSL.Text, "X底筋,@" & XJS(3), ""})
 
             End If
 
 
             If Val(H2.MText) - abh(1) >= MGBS1 * YJS(2) Then
-                acad.arrL.Add({"", "10202", XHJ1 & ";" & XHXGJ & ";" & XHJ1, YJS(1) & YJS(2), XHXGJZS & "*" & GJSL.Text, "Y底筋,@" & YJS(3), ""})
+                Acad.arrL.Add({"", "10202", XHJ1 & ";" & XHXGJ & ";" & XHJ1, YJS(1) & YJS(2), XHXGJZS & "*" & GJSL.Text, "Y底筋,@" & YJS(3), ""})
             Else
-                acad.arrL.Add({"", "5015", XHJ2 & ";" & XHJ1 & ";" & XHXGJ & ";" & XHJ1 & ";" & XHJ2, YJS(1) & YJS(2), XHXGJZS & "*" & GJSL.Text, "Y底筋,@" & YJS(3), ""})
+                Acad.arrL.Add({"", "5015", XHJ2 & ";" & XHJ1 & ";" & XHXGJ & ";" & XHJ1 & ";" & XHJ2, YJS(1) & YJS(2), XHXGJZS & "*" & GJSL.Text, "Y底筋,@" & YJS(3), ""})
 
             End If
 
@@ -183,17 +183,17 @@ Public Class 矩形直边柱墩
 
         If SFGJ.Text = "是" Then '环形水平筋
             '----加入环形水平筋（如果选择:水平筋暂时不设置
-            acad.arrL.Add({"", "4202", SPJ5 & ";" & SPJ6, SPJS(1) & SPJS(2), SPJ2 / 2 & "*" & GJSL.Text, "环形水平筋,@" & SPJS(3), ""})
+            Acad.arrL.Add({"", "4202", SPJ5 & ";" & SPJ6, SPJS(1) & SPJS(2), SPJ2 / 2 & "*" & GJSL.Text, "环形水平筋,@" & SPJS(3), ""})
         Else
-            acad.arrL.Add({"", "10202", D1 & ";" & SHPJ3 & ";" & D1, SPJS(1) & SPJS(2), SPJ2 & "*" & GJSL.Text, "X向水平筋,@" & SPJS(3), ""})
-            acad.arrL.Add({"", "10202", D1 & ";" & SHPJ4 & ";" & D1, SPJS(1) & SPJS(2), SPJ2 & "*" & GJSL.Text, "Y向水平筋,@" & SPJS(3), ""})
+            Acad.arrL.Add({"", "10202", D1 & ";" & SHPJ3 & ";" & D1, SPJS(1) & SPJS(2), SPJ2 & "*" & GJSL.Text, "X向水平筋,@" & SPJS(3), ""})
+            Acad.arrL.Add({"", "10202", D1 & ";" & SHPJ4 & ";" & D1, SPJS(1) & SPJS(2), SPJ2 & "*" & GJSL.Text, "Y向水平筋,@" & SPJS(3), ""})
 
 
 
         End If
 
-        ' Called once, after every row for this member is in acad.arrL.
-        acad.写入料表()
+        ' Called once, after every row for this member is in Acad.arrL.
+        Acad.写入料表()
 
         ' A new spec goes to the top and an existing one keeps its place. The list is cut to 20 by
         ' dropping index 20, one item per click.
