@@ -71,13 +71,13 @@ Public Class 矩形直边基坑
         '基坑长+2*直钩-保护层
         Dim 下排钢筋长度2 As Integer = Val(L1.MText) + Val(基坑宽度(0)) + Val(L3.MText) - B(0) - B(1)
         '在四面墙上有筋与无筋时
-        Dim 下排钢筋根数2 As Integer = 0
+        Dim 下排钢筋竖段长度2 As Integer = 0
         ' When H3 less top cover can hold 墙厚 diameters, the leg stops inside it. Otherwise the leg
         ' stops 3d short of the top, and the shortfall becomes the bend below.
         If (Val(H3.MText) - C(1)) >= bJ1(2) * 墙厚 Then
-            下排钢筋根数2 = Val(H1.MText) + Val(H2.MText) - C(0) + 墙厚 * bJ1(2)
+            下排钢筋竖段长度2 = Val(H1.MText) + Val(H2.MText) - C(0) + 墙厚 * bJ1(2)
         ElseIf (Val(H3.MText) - C(1)) < bJ1(2) * 墙厚 Then
-            下排钢筋根数2 = Val(H1.MText) + Val(H2.MText) + Val(H3.MText) - C(0) - C(1) - 3 * bJ1(2)
+            下排钢筋竖段长度2 = Val(H1.MText) + Val(H2.MText) + Val(H3.MText) - C(0) - C(1) - 3 * bJ1(2)
         End If
         '弯筋位置
         Dim 弯筋位置1 As Integer = 0
@@ -93,11 +93,11 @@ Public Class 矩形直边基坑
         Dim 下排钢筋根数3 As Integer = (Val(L1.MText) + Val(基坑宽度(0)) + Val(L3.MText) - B(0) - B(1)) / bJ1(3) + 1
         Dim 下排钢筋长度3 As Integer = Val(L1.MText) + Val(基坑宽度(1)) + Val(L3.MText) - B(0) - B(1)
         '在四面墙上有筋与无筋时
-        Dim 下排钢筋根数4 As Integer = 0
+        Dim 下排钢筋竖段长度4 As Integer = 0
         If (Val(H3.MText) - C(1)) >= bJ1(2) * 墙厚 Then
-            下排钢筋根数4 = Val(H1.MText) + Val(H2.MText) - C(0) + 墙厚 * bJ1(2)
+            下排钢筋竖段长度4 = Val(H1.MText) + Val(H2.MText) - C(0) + 墙厚 * bJ1(2)
         ElseIf (Val(H3.MText) - C(1)) < bJ1(2) * 墙厚 Then
-            下排钢筋根数4 = Val(H1.MText) + Val(H2.MText) + Val(H3.MText) - C(0) - C(1) - 底筋排数 * bJ1(2)
+            下排钢筋竖段长度4 = Val(H1.MText) + Val(H2.MText) + Val(H3.MText) - C(0) - C(1) - 底筋排数 * bJ1(2)
         End If
         '弯筋位置
         Dim 弯筋位置2 As Integer = 0
@@ -151,18 +151,18 @@ Public Class 矩形直边基坑
         If Val(H3.MText) - C(1) >= 墙厚 * bJ1(2) Then
             ' Row layout is name<qty>件, shape code, segment lengths joined by ";", bar spec,
             ' count*member quantity, description, blank. Only the first row carries the name.
-            Dim 数据() As String = {GJMC.Text & "<" & GJSL.Text & ">" & "件", "10202", "" & 下排钢筋根数2 & ";" & 下排钢筋长度2 & ";" & 下排钢筋根数2 & "", bJ1(1) + bJ1(2), "" & 下排钢筋根数1 & "*" & GJSL.Text, "X向底筋@" & bJ1(3), ""}
+            Dim 数据() As String = {GJMC.Text & "<" & GJSL.Text & ">" & "件", "10202", "" & 下排钢筋竖段长度2 & ";" & 下排钢筋长度2 & ";" & 下排钢筋竖段长度2 & "", bJ1(1) + bJ1(2), "" & 下排钢筋根数1 & "*" & GJSL.Text, "X向底筋@" & bJ1(3), ""}
             Acad.arrL.Add(数据)
         Else
-            Dim 数据() As String = {GJMC.Text & "<" & GJSL.Text & ">" & "件", "5015", "" & 弯筋位置1 & ";" & 下排钢筋根数2 & ";" & 下排钢筋长度2 & ";" & 下排钢筋根数2 & ";" & 弯筋位置1 & "", bJ1(1) + bJ1(2), "" & 下排钢筋根数1 & "*" & GJSL.Text, "X向底筋@" & bJ1(3), ""}
+            Dim 数据() As String = {GJMC.Text & "<" & GJSL.Text & ">" & "件", "5015", "" & 弯筋位置1 & ";" & 下排钢筋竖段长度2 & ";" & 下排钢筋长度2 & ";" & 下排钢筋竖段长度2 & ";" & 弯筋位置1 & "", bJ1(1) + bJ1(2), "" & 下排钢筋根数1 & "*" & GJSL.Text, "X向底筋@" & bJ1(3), ""}
             Acad.arrL.Add(数据)
         End If
 
         If Val(H3.MText) - C(1) >= 墙厚 * bJ1(2) Then
-            Dim 数据() As String = {"", "10202", "" & 下排钢筋根数4 & ";" & 下排钢筋长度3 & ";" & 下排钢筋根数4 & "", bJ1(1) + bJ1(2), "" & 下排钢筋根数3 & "*" & GJSL.Text, "Y向底筋@" & bJ1(3), ""}
+            Dim 数据() As String = {"", "10202", "" & 下排钢筋竖段长度4 & ";" & 下排钢筋长度3 & ";" & 下排钢筋竖段长度4 & "", bJ1(1) + bJ1(2), "" & 下排钢筋根数3 & "*" & GJSL.Text, "Y向底筋@" & bJ1(3), ""}
             Acad.arrL.Add(数据)
         Else
-            Dim 数据() As String = {"", "5015", "" & 弯筋位置2 & ";" & 下排钢筋根数4 & ";" & 下排钢筋长度3 & ";" & 下排钢筋根数4 & ";" & 弯筋位置2 & "", bJ1(1) + bJ1(2), "" & 下排钢筋根数3 & "*" & GJSL.Text, "Y向底筋@" & bJ1(3), ""}
+            Dim 数据() As String = {"", "5015", "" & 弯筋位置2 & ";" & 下排钢筋竖段长度4 & ";" & 下排钢筋长度3 & ";" & 下排钢筋竖段长度4 & ";" & 弯筋位置2 & "", bJ1(1) + bJ1(2), "" & 下排钢筋根数3 & "*" & GJSL.Text, "Y向底筋@" & bJ1(3), ""}
             Acad.arrL.Add(数据)
         End If
 
