@@ -22,7 +22,7 @@ Public Class 计算设置
 
     End Sub
 
-    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles 面筋弯钩.SelectedIndexChanged
+    Private Sub 面筋弯钩_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles 面筋弯钩.SelectedIndexChanged
 
     End Sub
 End Class
