@@ -20,7 +20,7 @@ Module Module1
         End If
         RaiseNO = Trim(RaiseNO)
     End Function
-    Private Sub detVl(ByRef Color%, ByRef Layer$, ByRef Index%)
+    Private Sub 取构件图层(ByRef Color%, ByRef Layer$, ByRef Index%)
         If Form1.RadioButton1.Checked Then
             Color = 2
             Index = 1
@@ -39,10 +39,10 @@ Module Module1
             Layer = "模板计算-板"
         End If
         ' The layer is turned on and unlocked before anything is drawn on it.
-        With CAD.Document.LayerS.Item(Layer)
+        With CAD.Document.Layers.Item(Layer)
             .LayerOn = True
         End With
-        With CAD.Document.LayerS(Layer)
+        With CAD.Document.Layers(Layer)
             .Lock = False
         End With
     End Sub
@@ -50,9 +50,9 @@ Module Module1
         If CAD.连接() = False Then Exit Sub
         Dim Layer As String = ""
         Dim Color%, Index%
-        detVl(Color, Layer, Index)
+        取构件图层(Color, Layer, Index)
         Dim PlaceOne = Function() As Boolean
-                           Dim Pts() As Double = GetPointS()
+                           Dim Pts() As Double = GetPoints()
                            If Pts Is Nothing Then Return False
                            Dim d#
                            Dim ss As String
@@ -65,7 +65,7 @@ Module Module1
         While PlaceOne()
         End While
     End Sub
-    Private Function GetPointS() As Double()
+    Private Function GetPoints() As Double()
         Dim bm As Boolean
         Dim lst As New List(Of Double)
         Dim v As Object = CAD.GetPoint1("指定第一点:")
@@ -95,7 +95,7 @@ Module Module1
         If CAD.连接() = False Then Exit Sub
         Dim Layer As String = ""
         Dim Color%, Index%
-        detVl(Color, Layer, Index)
+        取构件图层(Color, Layer, Index)
         Dim PlaceOne = Function() As Boolean
                            Dim Pt1 As Object = CAD.GetPoint1("指定第 1 点")
                            If Pt1 Is Nothing Then Return False
@@ -112,7 +112,7 @@ Module Module1
                                xyMin(0) = Math.Min(Pt1(0), Pt2(0))
                                xyMin(1) = Math.Min(Pt1(1), Pt2(1))
                                ' Corners go top-left, top-right, bottom-right, bottom-left and
-                               ' back to top-left. This gives the same closed shape that GetPointS
+                               ' back to top-left. This gives the same closed shape that GetPoints
                                ' returns.
                                x(0) = xyMin(0)
                                x(1) = xyMax(1)
