@@ -44,7 +44,7 @@ Namespace MBJS
         ''' 把经过 点（x,y 成对）的闭合轮廓和居中的名称做成块 名称，插入到 图层 上，颜色为 颜色。
         ''' 名称下一行写 序号（1 柱 2 墙 3 梁 4 板）和 d。
         ''' </summary>
-        Public Sub Example_AddBlock(名称 As String, 序号 As Integer, d As Double, 点 As Double(), 颜色 As Integer, 图层 As String)
+        Public Sub AddBlock(名称 As String, 序号 As Integer, d As Double, 点 As Double(), 颜色 As Integer, 图层 As String)
             Dim X As New List(Of Double), Y As New List(Of Double)
             For i As Integer = 0 To 点.Length - 2 Step 2
                 X.Add(点(i))

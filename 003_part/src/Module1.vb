@@ -58,7 +58,7 @@ Module Module1
                            Dim ss As String
                            ss = RaiseNO(Form1.TextBox1.Text)
                            d = Val(Form1.TextBox2.Text)
-                           CAD.Example_AddBlock(ss, Index, d, Pts, Color, Layer)
+                           CAD.AddBlock(ss, Index, d, Pts, Color, Layer)
                            Return True
                        End Function
         ' Places shapes repeatedly until the user cancels or leaves a polygon unclosed.
@@ -126,7 +126,7 @@ Module Module1
                                x(9) = x(1)
                                Dim ss As String = RaiseNO(Form1.TextBox1.Text)
                                d = Val(Form1.TextBox2.Text)
-                               CAD.Example_AddBlock(ss, Index, d, x, Color, Layer)
+                               CAD.AddBlock(ss, Index, d, x, Color, Layer)
                                Return True
                            Else
                                Return False
