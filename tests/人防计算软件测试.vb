@@ -40,7 +40,7 @@ Public Class 人防计算软件测试
                 Function(f As Global.人防计算软件.人防计算软件) f.框柱计算ToolStripMenuItem,
                 Function(f As Global.人防计算软件.人防计算软件) f.关于ToolStripMenuItem,
                 Function(f As Global.人防计算软件.人防计算软件) f.导出料表,
-                Function(f As Global.人防计算软件.人防计算软件) f.ToolStripMenuItem4,
+                Function(f As Global.人防计算软件.人防计算软件) f.导出CD型料表ToolStripMenuItem,
                 Function(f As Global.人防计算软件.人防计算软件) f.导出门框柱料表ToolStripMenuItem}
             打开的.Add(String.Join("/", 点菜单(项)))
         Next
@@ -55,7 +55,7 @@ Public Class 人防计算软件测试
         界面.执行(Sub()
                     Dim 主窗口 = 窗体.人防计算软件
                     AddHandler 主窗口.FormClosed, Sub() 关闭了 = True
-                    主窗口.退出ToolStripMenuItem1.PerformClick()
+                    主窗口.退出ToolStripMenuItem.PerformClick()
                 End Sub)
         Assert.True(关闭了)
     End Sub
@@ -90,8 +90,8 @@ Public Class 人防计算软件测试
                     For i = 0 To 输入.Count - 1
                         输入(i).Text = "值" & i
                     Next
-                    界面.弹窗(Sub() 主窗口.ToolStripMenuItem1.PerformClick(), 选文件(文件1))
-                    界面.弹窗(Sub() 主窗口.退出ToolStripMenuItem.PerformClick(), 选文件(文件2))
+                    界面.弹窗(Sub() 主窗口.保存数据ToolStripMenuItem.PerformClick(), 选文件(文件1))
+                    界面.弹窗(Sub() 主窗口.另存数据ToolStripMenuItem.PerformClick(), 选文件(文件2))
                     For Each c In 输入
                         c.Text = "改"
                     Next

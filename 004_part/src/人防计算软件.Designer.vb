@@ -69,9 +69,9 @@ Partial Class 人防计算软件
         Me.功能菜单ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.计算设置ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.打开数据ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.保存数据ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.另存数据ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.退出ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.退出ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.选项ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.料表部位ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.锚固参考ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -80,7 +80,7 @@ Partial Class 人防计算软件
         Me.框柱计算ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.料单ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.导出料表 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.导出CD型料表ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.导出门框柱料表ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.关于软件ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.关于ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -942,7 +942,7 @@ Partial Class 人防计算软件
         '
         '功能菜单ToolStripMenuItem
         '
-        Me.功能菜单ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.计算设置ToolStripMenuItem, Me.打开数据ToolStripMenuItem, Me.ToolStripMenuItem1, Me.退出ToolStripMenuItem, Me.退出ToolStripMenuItem1})
+        Me.功能菜单ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.计算设置ToolStripMenuItem, Me.打开数据ToolStripMenuItem, Me.保存数据ToolStripMenuItem, Me.另存数据ToolStripMenuItem, Me.退出ToolStripMenuItem})
         Me.功能菜单ToolStripMenuItem.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.功能菜单ToolStripMenuItem.Image = CType(resources.GetObject("功能菜单ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.功能菜单ToolStripMenuItem.Name = "功能菜单ToolStripMenuItem"
@@ -963,26 +963,26 @@ Partial Class 人防计算软件
         Me.打开数据ToolStripMenuItem.Size = New System.Drawing.Size(118, 22)
         Me.打开数据ToolStripMenuItem.Text = "打开数据"
         '
-        'ToolStripMenuItem1
+        '保存数据ToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Image = CType(resources.GetObject("ToolStripMenuItem1.Image"), System.Drawing.Image)
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(118, 22)
-        Me.ToolStripMenuItem1.Text = "保存数据"
+        Me.保存数据ToolStripMenuItem.Image = CType(resources.GetObject("保存数据ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.保存数据ToolStripMenuItem.Name = "保存数据ToolStripMenuItem"
+        Me.保存数据ToolStripMenuItem.Size = New System.Drawing.Size(118, 22)
+        Me.保存数据ToolStripMenuItem.Text = "保存数据"
+        '
+        '另存数据ToolStripMenuItem
+        '
+        Me.另存数据ToolStripMenuItem.Image = CType(resources.GetObject("另存数据ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.另存数据ToolStripMenuItem.Name = "另存数据ToolStripMenuItem"
+        Me.另存数据ToolStripMenuItem.Size = New System.Drawing.Size(118, 22)
+        Me.另存数据ToolStripMenuItem.Text = "另存数据"
         '
         '退出ToolStripMenuItem
         '
         Me.退出ToolStripMenuItem.Image = CType(resources.GetObject("退出ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.退出ToolStripMenuItem.Name = "退出ToolStripMenuItem"
         Me.退出ToolStripMenuItem.Size = New System.Drawing.Size(118, 22)
-        Me.退出ToolStripMenuItem.Text = "另存数据"
-        '
-        '退出ToolStripMenuItem1
-        '
-        Me.退出ToolStripMenuItem1.Image = CType(resources.GetObject("退出ToolStripMenuItem1.Image"), System.Drawing.Image)
-        Me.退出ToolStripMenuItem1.Name = "退出ToolStripMenuItem1"
-        Me.退出ToolStripMenuItem1.Size = New System.Drawing.Size(118, 22)
-        Me.退出ToolStripMenuItem1.Text = "退出"
+        Me.退出ToolStripMenuItem.Text = "退出"
         '
         '选项ToolStripMenuItem
         '
@@ -1029,7 +1029,7 @@ Partial Class 人防计算软件
         '
         '料单ToolStripMenuItem
         '
-        Me.料单ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.导出料表, Me.ToolStripMenuItem4, Me.导出门框柱料表ToolStripMenuItem})
+        Me.料单ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.导出料表, Me.导出CD型料表ToolStripMenuItem, Me.导出门框柱料表ToolStripMenuItem})
         Me.料单ToolStripMenuItem.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.料单ToolStripMenuItem.Image = CType(resources.GetObject("料单ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.料单ToolStripMenuItem.Name = "料单ToolStripMenuItem"
@@ -1043,12 +1043,12 @@ Partial Class 人防计算软件
         Me.导出料表.Size = New System.Drawing.Size(154, 22)
         Me.导出料表.Text = "导出A/B型料表"
         '
-        'ToolStripMenuItem4
+        '导出CD型料表ToolStripMenuItem
         '
-        Me.ToolStripMenuItem4.Image = CType(resources.GetObject("ToolStripMenuItem4.Image"), System.Drawing.Image)
-        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
-        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(154, 22)
-        Me.ToolStripMenuItem4.Text = "导出C/D型料表"
+        Me.导出CD型料表ToolStripMenuItem.Image = CType(resources.GetObject("导出CD型料表ToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.导出CD型料表ToolStripMenuItem.Name = "导出CD型料表ToolStripMenuItem"
+        Me.导出CD型料表ToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.导出CD型料表ToolStripMenuItem.Text = "导出C/D型料表"
         '
         '导出门框柱料表ToolStripMenuItem
         '

@@ -46,7 +46,7 @@ Partial Public Class 人防计算软件
         人防锚固.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub 保存数据ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保存数据ToolStripMenuItem.Click
         Dim filename As String = "", sd As 新料表.数据文件
         ' filename starts empty, so this test always passes and the save dialog is always shown;
         ' cancelling it leaves before any data file object is created or anything is written.
@@ -202,7 +202,7 @@ Partial Public Class 人防计算软件
         sd.保存(filename, False)
     End Sub
 
-    Private Sub 退出ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出ToolStripMenuItem.Click
+    Private Sub 另存数据ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 另存数据ToolStripMenuItem.Click
         Dim filename As String = ""
         filename = ""
         ' The save dialog is always shown here; cancelling it exits before anything is written.

@@ -168,14 +168,14 @@ Partial Public Class 人防计算软件
 
     End Sub
 
-    Private Sub 退出ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出ToolStripMenuItem1.Click
+    Private Sub 退出ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出ToolStripMenuItem.Click
         Me.Close()
     End Sub
 
     ''' <summary>
     ''' Shows only a notice. No file is written and no input is read.
     ''' </summary>
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click, 导出料表.Click
+    Private Sub 导出CD型料表ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 导出CD型料表ToolStripMenuItem.Click, 导出料表.Click
         MsgBox("正在完善中，敬请期待!!!", MsgBoxStyle.OkOnly, "友情提示!!!")
     End Sub
 

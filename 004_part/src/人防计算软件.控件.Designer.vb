@@ -52,15 +52,15 @@ Partial Class 人防计算软件
     Friend WithEvents Label34 As System.Windows.Forms.Label
     Friend WithEvents Label36 As System.Windows.Forms.Label
     Friend WithEvents Label35 As System.Windows.Forms.Label
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 导出CD型料表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents U9 As System.Windows.Forms.CheckBox
     Friend WithEvents U15 As System.Windows.Forms.CheckBox
     Friend WithEvents U4 As System.Windows.Forms.CheckBox
     Friend WithEvents U1 As System.Windows.Forms.CheckBox
     Friend WithEvents Label37 As System.Windows.Forms.Label
     Friend WithEvents Label38 As System.Windows.Forms.Label
-    Friend WithEvents 退出ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 退出ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 保存数据ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MKSPJ As System.Windows.Forms.TextBox
     Friend WithEvents MKSPJ1 As System.Windows.Forms.TextBox
     Friend WithEvents 门框柱数据输入 As System.Windows.Forms.GroupBox
@@ -194,7 +194,7 @@ Partial Class 人防计算软件
     Friend WithEvents 功能菜单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 计算设置ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 打开数据ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 退出ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 另存数据ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 选项ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 料表部位ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 料单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
