@@ -27,13 +27,13 @@ Partial Public Class 人防计算软件
     ''' The label is refreshed on every tick, so it can lag the clock by up to one timer interval.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Label5.Text = GetYear()
+        Label5.Text = GetTime()
     End Sub
     ''' <summary>
-    ''' Returns the current time of day as hour and minute, not a year. Neither part is zero-padded
+    ''' Returns the current time of day as hour and minute. Neither part is zero-padded
     ''' and the hour is on the 24-hour clock, so 9:05 shows as "9点5分" and 21:30 shows as "21点30分".
     ''' </summary>
-    Private Function GetYear() As String
+    Private Function GetTime() As String
         Dim YD As DateTime
         YD = DateTime.Now()
         Return (YD.Hour() & "点" & YD.Minute() & "分")

@@ -6,7 +6,7 @@ Partial Public Class 人防计算软件
     ''' before the user sees the window.
     ''' </summary>
     Private Sub 人防计算软件_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Label5.Text = GetYear()
+        Me.Label5.Text = GetTime()
         ' Tick comes through the message loop on the UI thread, so its handler can touch controls
         ' directly. The first Tick arrives only after Interval elapses.
         Me.Timer1.Start()
