@@ -204,7 +204,6 @@ Partial Public Class 人防计算软件
 
     Private Sub 另存数据ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 另存数据ToolStripMenuItem.Click
         Dim filename As String = ""
-        filename = ""
         ' The save dialog is always shown here; cancelling it exits before anything is written.
         Dim FileDialog = New SaveFileDialog()
         ' Same single .RF filter as the other save handler.
