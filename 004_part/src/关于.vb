@@ -4,7 +4,7 @@ Public NotInheritable Class 关于
     ''' Overwrites the designer's placeholder texts with assembly attributes, so edit those
     ''' attributes instead.
     ''' </summary>
-    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub 关于_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '得到此程序集的标题
         ' 将程序集版本设置为版本标签。
         '得到此程序集的程度名称
