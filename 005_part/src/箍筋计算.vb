@@ -7,18 +7,12 @@ Public Class 箍筋计算
         End If
         Me.WindowState = FormWindowState.Minimized
 
-        Dim jm As String = CAD.Acad.拾取文字("", 3)
-        Me.JMCC.Text = jm
-        Dim jjText As String = CAD.Acad.拾取文字("", 3)
-        Me.JJ.Text = jjText
-        Dim bjText As String = CAD.Acad.拾取文字("", 3)
-        Me.BJ.Text = bjText
-        Dim hjText As String = CAD.Acad.拾取文字("", 3)
-        Me.HJ.Text = hjText
-        Dim wgText As String = CAD.Acad.拾取文字("", 3)
-        Me.WG.Text = wgText
-        Dim ngText As String = CAD.Acad.拾取文字("", 3)
-        Me.NG.Text = ngText
+        Me.JMCC.Text = CAD.Acad.拾取文字("", 3)
+        Me.JJ.Text = CAD.Acad.拾取文字("", 3)
+        Me.BJ.Text = CAD.Acad.拾取文字("", 3)
+        Me.HJ.Text = CAD.Acad.拾取文字("", 3)
+        Me.WG.Text = CAD.Acad.拾取文字("", 3)
+        Me.NG.Text = CAD.Acad.拾取文字("", 3)
 
         CAD.Acad.窗体小化()
         Me.WindowState = FormWindowState.Normal
