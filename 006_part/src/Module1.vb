@@ -30,7 +30,7 @@ Public Module Module1
         End Try
     End Function
     Function 布置墙(ByVal txt As String) As Boolean
-        Dim A As Double, W As Long, X As Long, Z As Long, R As Boolean, Water() As Double, 点1, 点2, 文字对象 As Object, d As String
+        Dim A As Double, W As Long, X As Long, Z As Long, R As Boolean, 插入点() As Double, 点1, 点2, 文字对象 As Object, d As String
         布置墙 = False
         If 连接CAD() Then
             Try
@@ -46,25 +46,25 @@ Public Module Module1
                     R = False
                     W = Z
                 End If
-                Dim a45 As Boolean
+                Dim 正向 As Boolean
                 If R Then
-                    a45 = IIf(点1(0) < 点2(0), True, False)
+                    正向 = 点1(0) < 点2(0)
                 Else
-                    a45 = IIf(点1(1) < 点2(1), True, False)
+                    正向 = 点1(1) < 点2(1)
                 End If
-                ReDim Water(2)
+                ReDim 插入点(2)
                 If R Then
                     ' The label sits 550 before the wall's midpoint, offset 100 or 300 to the side
                     ' by pick direction. For example, (0,0) to (4000,10) puts it at (1450,100).
-                    Water(0) = IIf(a45, 点1(0) + W / 2 - 550, 点2(0) + W / 2 - 550)
-                    Water(1) = IIf(a45, 点1(1) + 100, 点1(1) - 300)
+                    插入点(0) = IIf(正向, 点1(0) + W / 2 - 550, 点2(0) + W / 2 - 550)
+                    插入点(1) = IIf(正向, 点1(1) + 100, 点1(1) - 300)
                 Else
-                    Water(0) = IIf(a45, 点1(0) - 100, 点1(0) + 300)
-                    Water(1) = IIf(a45, 点1(1) + W / 2 - 550, 点2(1) + W / 2 - 550)
+                    插入点(0) = IIf(正向, 点1(0) - 100, 点1(0) + 300)
+                    插入点(1) = IIf(正向, 点1(1) + W / 2 - 550, 点2(1) + W / 2 - 550)
                 End If
                 A = IIf(R, 0, Math.PI / 2)
                 d = txt & W
-                文字对象 = Dment.ModelSpace.AddText(d, Water, 250)
+                文字对象 = Dment.ModelSpace.AddText(d, 插入点, 250)
                 文字对象.Height = 200
                 文字对象.Rotation = A
                 文字对象.Color = 2
