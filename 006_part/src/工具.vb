@@ -3,11 +3,11 @@ Imports Autodesk.AutoCAD.Interop
 Public Class 工具
     Public Shared Sub 构件统计(Te As String)
         If 连接CAD() Then
-            Dim 构件contects, 构件表尺寸 As ArrayList
+            Dim 构件标签, 构件表尺寸 As ArrayList
             Dim 构件型号 As String
             Dim xuanji As AcadSelectionSet
             Dim tpoint As Object
-            构件contects = New ArrayList
+            构件标签 = New ArrayList
             ' The set name is fixed, so Finally deletes the set for the next run.
             xuanji = Dment.SelectionSets.Add("xZBQ")
             Try
@@ -19,7 +19,7 @@ Public Class 工具
                         Dim biaoqian As String
                         biaoqian = obj.TextString
                         If InStr(biaoqian, Te) <> 0 Then
-                            构件contects.Add(biaoqian)
+                            构件标签.Add(biaoqian)
                         End If
                     End If
                 Next
@@ -28,18 +28,18 @@ Public Class 工具
                 '选择解除异常
             Finally
                 xuanji.Delete()  '删除选集
-                If 构件contects.Count > 0 Then
+                If 构件标签.Count > 0 Then
                     构件表尺寸 = New ArrayList
-                    For i = 0 To 构件contects.Count - 1
-                        构件型号 = 构件contects(i)
+                    For i = 0 To 构件标签.Count - 1
+                        构件型号 = 构件标签(i)
                         ' Counted labels are blanked below, so a blank here means already counted.
                         If 构件型号 <> "" Then
                             Dim 个数 As Long
                             个数 = 0
-                            For y = i To 构件contects.Count - 1
-                                If 构件contects(y) <> "" And 构件contects(y) = 构件型号 Then
+                            For y = i To 构件标签.Count - 1
+                                If 构件标签(y) <> "" And 构件标签(y) = 构件型号 Then
                                     个数 = 个数 + 1
-                                    构件contects(y) = ""
+                                    构件标签(y) = ""
                                 End If
                             Next
                             Dim shuju As String
