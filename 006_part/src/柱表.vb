@@ -118,7 +118,7 @@ Public Class 柱表
             Try
                 Dim b As Boolean = True
                 While b
-                    Dim str1 As String = GetPot2()
+                    Dim str1 As String = 拾取截面()
 
                     ' An empty result from failed picks or a zero span ends the loop.
                     If str1 <> "" Then
@@ -142,7 +142,7 @@ Public Class 柱表
                 While b
                     ' Each scaled span loses Bf2 (30), so a span of 30 or less, or a failed pick,
                     ' stops picking.
-                    Dim b1 As Long = GetPot() - Bf2
+                    Dim b1 As Long = 拾取长度() - Bf2
                     If b1 > 0 Then
                         Dim str1 As String = "L" & CStr(b1)
                         If Tbox2.Text <> "" Then Tbox2.Text &= vbCrLf
@@ -158,7 +158,7 @@ Public Class 柱表
     End Sub
 
 
-    Private Function GetPot() As Long
+    Private Function 拾取长度() As Long
         Dim Res As Long = 0
         Dim Res1 As Long
         Dim Res2 As Long
@@ -173,7 +173,7 @@ Public Class 柱表
         '----等比例
         Return Res * ZOOM
     End Function
-    Private Function GetPot2() As String
+    Private Function 拾取截面() As String
         Dim Res As String = ""
 
 
