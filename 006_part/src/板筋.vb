@@ -9,11 +9,11 @@ Module 板筋
         找到的起点单线 = New ArrayList
         Dim 编号 As Integer = -1
         Dim ss As AcadSelectionSet
-        Dim 标注线 As New ArrayList
-        Dim 文字 As ArrayList
+        Dim 文字 As New ArrayList
+        Dim 标注线 As ArrayList
         Dim 线坐标 As Double
         Dim 筋长 As Long
-        文字 = New ArrayList
+        标注线 = New ArrayList
         间距标注数字 = Jj
         Try
             ' Add throws when a set named "6BQ" still exists, so that set is reused. It is deleted
@@ -37,10 +37,10 @@ Module 板筋
                                 间距标注数字 = Jj
                             End If
                         Else
-                            标注线.Add(item)
+                            文字.Add(item)
                         End If
                     Case "AcDbPolyline"
-                        文字.Add(item)
+                        标注线.Add(item)
                 End Select
             Next
             ' Only the direction of the first selected line counts; lines in the other direction
@@ -101,8 +101,8 @@ Module 板筋
                         Dim a4 As Long = 0
                         Dim a3 ''方头板筋标注信息
                         a3 = Nothing
-                        If 标注线.Count > 0 Then
-                            For Each item In 标注线
+                        If 文字.Count > 0 Then
+                            For Each item In 文字
                                 Dim pPt As Object
                                 Dim Lx1 As Double
                                 pPt = item.InsertionPoint
@@ -246,12 +246,12 @@ Module 板筋
                         End If
                         ' Every other plain label is deleted, while a3 is kept because it now
                         ' holds the result. Spacing texts are in neither list and stay.
-                        For Each 单线 In 标注线
+                        For Each 单线 In 文字
                             If a3 IsNot 单线 Then
                                 单线.Delete()
                             End If
                         Next
-                        For Each 单线 In 文字
+                        For Each 单线 In 标注线
                             单线.Delete()
                         Next
                     Else
